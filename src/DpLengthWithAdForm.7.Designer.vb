@@ -1,0 +1,4 @@
+Partial Class DpLengthWithAdForm
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -9,10 +9,7 @@ Partial Public Class AdDisplayForm
     Inherits System.Windows.Forms.Form
     Implements IConfigurableForm
 
-    Public Property escExit As Boolean
 
-    Private Property JDQuery As JdQuery
-    Private Property DataQuery As DataQuery
 
     ''' <summary>
     ''' Exposes the mycon field as an untyped Object through the interface, so callers must cast it

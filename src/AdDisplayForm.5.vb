@@ -239,7 +239,6 @@ Partial Public Class AdDisplayForm
 
     End Sub
 
-    Public Event NotifyFormEnded As cspModels.IConfigurableForm.NotifyFormEndedEventHandler Implements cspModels.IConfigurableForm.NotifyFormEnded
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
         ' The host is notified before escExit is set and the form closes. Handlers therefore run
         ' while the form is still open.

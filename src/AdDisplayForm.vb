@@ -90,7 +90,7 @@ Partial Public Class AdDisplayForm
     ''' <summary>
     ''' Stays False until something sets it through the interface.
     ''' </summary>
-    Property escExit As Boolean = False Implements IConfigurableForm.escExit
+    Property escExit As Boolean = False
 
     ''' <summary>
     ''' Both stay 0 until assigned, so any size derived from them before that is zero.

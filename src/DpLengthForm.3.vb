@@ -8,7 +8,6 @@ Partial Public Class DpLengthForm
 
 #Region "Properties Of Form"
 
-    Public Property escExit As Boolean
 
     Private Property JdQueries As JdQuery
         Get
@@ -19,14 +18,6 @@ Partial Public Class DpLengthForm
         End Set
     End Property
 
-    Private Property DataQuery As DataQuery
-        Get
-            Return _doctorQueries
-        End Get
-        Set(value As DataQuery)
-            _doctorQueries = value
-        End Set
-    End Property
 
 #End Region
 

@@ -242,7 +242,6 @@ Partial Public Class DpLengthForm
     ''' <summary>
     ''' Within this class, only the close button sets this to True.
     ''' </summary>
-    Public Property escExit As Boolean
 
     Private Sub btnclose_Click(sender As Object, e As EventArgs) Handles btnclose.Click
 

@@ -58,7 +58,7 @@ Partial Class DpLengthForm
     ''' Two declarations share this line. moredaegi is declared without a size and stays Nothing
     ''' until it is ReDim'd or assigned, so indexing it before then throws NullReferenceException.
     ''' </summary>
-    Dim daegirotation As Integer : Dim moredaegi() As Boolean
+    Dim moredaegi() As Boolean
     ''' <summary>
     ''' Typed as Object, so member calls on it compile only with late binding and are resolved and
     ''' checked at run time.

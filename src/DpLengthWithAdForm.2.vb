@@ -7,11 +7,8 @@ Partial Public Class DpLengthWithAdForm
     Inherits System.Windows.Forms.Form
     Implements IConfigurableForm
 
-    Public Property escExit As Boolean
 
 #Region "DailyQuery"
-    Private Property JDQuery As JdQuery
-    Private Property Calculator As DataQuery
 #End Region
 
 

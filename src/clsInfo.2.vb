@@ -24,6 +24,7 @@ Module modInfo
         cUsrR.All = "1"
         Dim f As New frmInfoMain
         f.CurrentUser = cUsrR
+        f.Connection = myCon
         f.ShowDialog()
     End Sub
 

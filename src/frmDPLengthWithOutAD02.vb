@@ -101,7 +101,6 @@ Partial Public Class frmDpLengthWithOutAD02
     ''' run time and compile only with Option Strict Off, so a misspelt member shows up as an
     ''' exception when the call runs.
     ''' </summary>
-    Public mycon As Object
 
     Dim nowRotaion() As Integer
 

@@ -3,8 +3,6 @@ Partial Public Class frmDpLayout03
 
 #Region "変数宣言"
 
-    Private Property JDQuery As JdQuery
-    Private Property DataSource As DataQuery
 
 #End Region
 

@@ -15,8 +15,8 @@ Imports AxWMPLib
 Partial Public Class frmDpLayout03
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Private Property JDQuery As JdQuery
-    Private Property DataSource As DataQuery
+    Private Property JDQuery As New JdQuery
+    Private Property DataSource As New DataQuery
 
     Private Sub showDaegiDisplay()
 

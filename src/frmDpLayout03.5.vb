@@ -44,8 +44,8 @@ Partial Public Class frmDpLayout03
           ElseIf dt1.Rows(num - 1)("jdcheck") = 3 And (Trim(dt1.Rows(num - 1)("jd_etc5") & "") = "1") Then
             '진료중
             pnljiningback(alpha)(pNum).Visible = True
-            pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.Highlight
-            pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.Highlight
+            pnljiningback(alpha)(pNum).Style.BackColor1.Color = SystemColors.Highlight
+            pnljiningback(alpha)(pNum).Style.BackColor2.Color = SystemColors.Highlight
             lbljinIng(alpha)(num - 1).Text = "진료중"
           ElseIf dt1.Rows(num - 1)("jd_boryu") = "1" Then
             ' Or does not short-circuit, so all three fields are read. Any one of x-ray, lab or pt
@@ -59,8 +59,8 @@ Partial Public Class frmDpLayout03
             Else
               '보류중
               pnljiningback(alpha)(pNum).Visible = True
-              pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.InactiveCaption
-              pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.InactiveCaption
+              pnljiningback(alpha)(pNum).Style.BackColor1.Color = SystemColors.InactiveCaption
+              pnljiningback(alpha)(pNum).Style.BackColor2.Color = SystemColors.InactiveCaption
               lbljinIng(alpha)(pNum).Text = "보류중"
             End If
           ElseIf Trim(dt1.Rows(num - 1)("jd_etc7") & "") = "1" Then
@@ -91,8 +91,8 @@ Partial Public Class frmDpLayout03
           If dt1.Rows(num - 1)("jdcheck") = 3 And (Trim(dt1.Rows(num - 1)("jd_etc5") & "") = "1") Then
             '진료
             pnljiningback(alpha)(pNum).Visible = True
-            pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.Highlight
-            pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.Highlight
+            pnljiningback(alpha)(pNum).Style.BackColor1.Color = SystemColors.Highlight
+            pnljiningback(alpha)(pNum).Style.BackColor2.Color = SystemColors.Highlight
             lbljinIng(alpha)(num - 1).Text = "진료중"
           ElseIf dt1.Rows(num - 1)("jd_boryu") = "1" Then
             If dt1.Rows(num - 1)("jd_xray") = "1" Or dt1.Rows(num - 1)("jd_lab") = "1" Or dt1.Rows(num - 1)("jd_pt") = "1" Then
@@ -104,8 +104,8 @@ Partial Public Class frmDpLayout03
             Else
               '보류중
               pnljiningback(alpha)(pNum).Visible = True
-              pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.InactiveCaption
-              pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.InactiveCaption
+              pnljiningback(alpha)(pNum).Style.BackColor1.Color = SystemColors.InactiveCaption
+              pnljiningback(alpha)(pNum).Style.BackColor2.Color = SystemColors.InactiveCaption
               lbljinIng(alpha)(pNum).Text = "보류중"
             End If
           ElseIf Trim(dt1.Rows(num - 1)("jd_etc7") & "") = "1" Then

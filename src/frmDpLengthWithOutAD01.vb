@@ -66,7 +66,6 @@ Partial Public Class frmDpLengthWithOutAD01
   ''' misspelled member or a wrong argument still compiles and only fails when that line runs. Being
   ''' Public, code outside this form can replace it.
   ''' </summary>
-  Public mycon As Object
   ''' <summary>
   ''' Like the array above, this one is Nothing until it is sized, so any indexing must come after
   ''' it is allocated.

@@ -21,7 +21,6 @@ Partial Public Class frmDpLengthWithOutAD02
     ''' </summary>
     Public myConValue As Object
     Private Property JDQuery As JdQuery
-    Private Property DisplayQueue As DataQuery
 
     Public Property myCon As Object Implements IConfigurableForm.myCon
         Get

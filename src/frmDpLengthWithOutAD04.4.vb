@@ -5,8 +5,6 @@ Partial Public Class frmDpLengthWithOutAD04
     Inherits System.Windows.Forms.Form
     Implements IConfigurableForm
 
-    Private WithEvents JDQuery As JdQuery
-    Private WithEvents DoctorQuery As DataQuery
 
 
     Private Property IConfigurableForm_myCon As Object Implements IConfigurableForm.myCon

@@ -222,57 +222,57 @@ Partial Public Class frmInfoMain
         If btnOpen.Visible = False Then
             If chkdgNum1.Checked = True Then
                 If pnlDPconfig.Enabled = False Then
-                    If ChkFrm(0).Checked = True Then
+                    If chk(0).Checked = True Then
                         frmDpLayoutB00.Close()
-                    ElseIf ChkFrm(1).Checked = True Then
+                    ElseIf chk(1).Checked = True Then
                         frmDpLayout01.Close()
-                    ElseIf ChkFrm(2).Checked = True Then
+                    ElseIf chk(2).Checked = True Then
                         frmDpLayout02.Close()
-                    ElseIf ChkFrm(3).Checked = True Then
+                    ElseIf chk(3).Checked = True Then
                         frmDpLayout03.Close()
-                    ElseIf ChkFrm(4).Checked = True Then
+                    ElseIf chk(4).Checked = True Then
                         frmDpLayout04.Close()
-                    ElseIf ChkFrm(5).Checked = True Then
+                    ElseIf chk(5).Checked = True Then
                         frmDpLayout05.Close()
-                    ElseIf ChkFrm(6).Checked = True Then
+                    ElseIf chk(6).Checked = True Then
                         frmDpLayout06.Close()
-                    ElseIf ChkFrm(7).Checked = True Then
+                    ElseIf chk(7).Checked = True Then
                         frmDpLayout07.Close()
-                    ElseIf ChkFrm(8).Checked = True Then
+                    ElseIf chk(8).Checked = True Then
                         frmDpLayout08.Close()
-                    ElseIf ChkFrm(9).Checked = True Then
+                    ElseIf chk(9).Checked = True Then
                         frmDpLayout09.Close()
-                    ElseIf ChkFrm(10).Checked = True Then
+                    ElseIf chk(10).Checked = True Then
                         frmDpLayout10.Close()
-                    ElseIf ChkFrm(11).Checked = True Then
+                    ElseIf chk(11).Checked = True Then
                         frmDpLayout11.Close()
-                    ElseIf ChkFrm(12).Checked = True Then
+                    ElseIf chk(12).Checked = True Then
                         frmDpLayout12.Close()
                     End If
                 End If
             ElseIf chkdgNum2.Checked = True Then
                 If pnlDPconfig.Enabled = False Then
-                    If ChkFrm(0).Checked = True Then
+                    If chk(0).Checked = True Then
                         frmDpLayoutB00.Close()
-                    ElseIf ChkFrm(1).Checked = True Then
+                    ElseIf chk(1).Checked = True Then
                         frmDpLayoutB01.Close()
-                    ElseIf ChkFrm(2).Checked = True Then
+                    ElseIf chk(2).Checked = True Then
                         frmDpLayoutB02.Close()
-                    ElseIf ChkFrm(3).Checked = True Then
+                    ElseIf chk(3).Checked = True Then
                         frmDpLayoutB03.Close()
-                    ElseIf ChkFrm(4).Checked = True Then
+                    ElseIf chk(4).Checked = True Then
                         frmDpLayoutB04.Close()
-                    ElseIf ChkFrm(6).Checked = True Then
+                    ElseIf chk(6).Checked = True Then
                         frmDpLayoutB06.Close()
-                    ElseIf ChkFrm(7).Checked = True Then
+                    ElseIf chk(7).Checked = True Then
                         frmDpLayoutB07.Close()
-                    ElseIf ChkFrm(9).Checked = True Then
+                    ElseIf chk(9).Checked = True Then
                         frmDpLayoutB09.Close()
-                    ElseIf ChkFrm(10).Checked = True Then
+                    ElseIf chk(10).Checked = True Then
                         frmDpLayout10.Close()
-                    ElseIf ChkFrm(11).Checked = True Then
+                    ElseIf chk(11).Checked = True Then
                         frmDpLayout11.Close()
-                    ElseIf ChkFrm(12).Checked = True Then
+                    ElseIf chk(12).Checked = True Then
                         frmDpLayout12.Close()
                     End If
                 End If

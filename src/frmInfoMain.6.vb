@@ -33,55 +33,55 @@ Partial Public Class frmInfoMain
         If chkdgNum1.Checked = True Then
             ' If any of options Me(0) to Me(3) is checked, every volume is left untouched.
             For i = 0 To 3
-                If Me(i).Checked = True Then Return
+                If chk(i).Checked = True Then Return
             Next
 
-            If Me(4).Checked = True Then
+            If chk(4).Checked = True Then
                 ' The slider value is multiplied by 655.35, so 100 gives 65535 and 50 gives
                 ' 32767.5. The layout form field used here must already be assigned when this
                 ' runs.
                 frmDpLayout04.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(5).Checked = True Then
+            ElseIf chk(5).Checked = True Then
                 frmDpLayout05.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(6).Checked = True Then
+            ElseIf chk(6).Checked = True Then
                 frmDpLayout06.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(7).Checked = True Then
+            ElseIf chk(7).Checked = True Then
                 frmDpLayout07.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(8).Checked = True Then
+            ElseIf chk(8).Checked = True Then
                 frmDpLayout08.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(9).Checked = True Then
+            ElseIf chk(9).Checked = True Then
                 frmDpLayout09.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(10).Checked = True Then
+            ElseIf chk(10).Checked = True Then
                 frmDpLayout10.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(11).Checked = True Then
+            ElseIf chk(11).Checked = True Then
                 frmDpLayout11.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(12).Checked = True Then
+            ElseIf chk(12).Checked = True Then
                 frmDpLayout12.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
             End If
         ElseIf chkdgNum2.Checked = True Then
             For i = 0 To 3
-                If Me(i).Checked = True Then Return
+                If chk(i).Checked = True Then Return
             Next
 
             ' In this branch options 5 and 8 change nothing. Options 10 to 12 use the same
             ' frmDpLayout10 to frmDpLayout12 forms as the first branch.
-            If Me(4).Checked = True Then
+            If chk(4).Checked = True Then
                 frmDpLayoutB04.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(5).Checked = True Then
+            ElseIf chk(5).Checked = True Then
                 Return
-            ElseIf Me(6).Checked = True Then
+            ElseIf chk(6).Checked = True Then
                 frmDpLayoutB06.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(7).Checked = True Then
+            ElseIf chk(7).Checked = True Then
                 frmDpLayoutB07.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(8).Checked = True Then
+            ElseIf chk(8).Checked = True Then
                 Return
-            ElseIf Me(9).Checked = True Then
+            ElseIf chk(9).Checked = True Then
                 frmDpLayoutB09.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(10).Checked = True Then
+            ElseIf chk(10).Checked = True Then
                 frmDpLayout10.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(11).Checked = True Then
+            ElseIf chk(11).Checked = True Then
                 frmDpLayout11.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
-            ElseIf Me(12).Checked = True Then
+            ElseIf chk(12).Checked = True Then
                 frmDpLayout12.VideoGrabber1.AudioVolume = sld_tv.Value * 655.35
             End If
         End If
@@ -98,49 +98,49 @@ Partial Public Class frmInfoMain
 
         If chkdgNum1.Checked = True Then
             For i = 0 To 3
-                If Me(i).Checked = True Then Return
+                If chk(i).Checked = True Then Return
             Next
-            If Me(4).Checked = True Then
+            If chk(4).Checked = True Then
                 frmDpLayout04.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(5).Checked = True Then
+            ElseIf chk(5).Checked = True Then
                 frmDpLayout05.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(6).Checked = True Then
+            ElseIf chk(6).Checked = True Then
                 frmDpLayout06.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(7).Checked = True Then
+            ElseIf chk(7).Checked = True Then
                 frmDpLayout07.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(8).Checked = True Then
+            ElseIf chk(8).Checked = True Then
                 frmDpLayout08.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(9).Checked = True Then
+            ElseIf chk(9).Checked = True Then
                 frmDpLayout09.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(10).Checked = True Then
+            ElseIf chk(10).Checked = True Then
                 frmDpLayout10.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(11).Checked = True Then
+            ElseIf chk(11).Checked = True Then
                 frmDpLayout11.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(12).Checked = True Then
+            ElseIf chk(12).Checked = True Then
                 frmDpLayout12.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
             End If
 
         ElseIf chkdgNum2.Checked = True Then
             For i = 0 To 3
-                If Me(i).Checked = True Then Return
+                If chk(i).Checked = True Then Return
             Next
-            If Me(4).Checked = True Then
+            If chk(4).Checked = True Then
                 frmDpLayoutB04.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(5).Checked = True Then
+            ElseIf chk(5).Checked = True Then
                 Return
-            ElseIf Me(6).Checked = True Then
+            ElseIf chk(6).Checked = True Then
                 frmDpLayoutB06.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(7).Checked = True Then
+            ElseIf chk(7).Checked = True Then
                 frmDpLayoutB07.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(8).Checked = True Then
+            ElseIf chk(8).Checked = True Then
                 Return
-            ElseIf Me(9).Checked = True Then
+            ElseIf chk(9).Checked = True Then
                 frmDpLayoutB09.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(10).Checked = True Then
+            ElseIf chk(10).Checked = True Then
                 frmDpLayout10.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(11).Checked = True Then
+            ElseIf chk(11).Checked = True Then
                 frmDpLayout11.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
-            ElseIf Me(12).Checked = True Then
+            ElseIf chk(12).Checked = True Then
                 frmDpLayout12.AxWindowsMediaPlayer1.settings.volume = sldVideoVol.Value
             End If
 

@@ -417,56 +417,56 @@ Partial Public Class frmInfoMain
         Dim i As Integer
         ' Only the first checked radio in the chain is acted on.
         If chkdgNum1.Checked = True Then
-            If rdoPrintOff00.Checked Then
+            If chkDpLayout00.Checked Then
                 frmDpLayout00.Close()
-            ElseIf rdoPrintOff01.Checked Then
+            ElseIf chkDpLayout01.Checked Then
                 frmDpLayout01.Close()
-            ElseIf rdoPrintOff02.Checked Then
+            ElseIf chkDpLayout02.Checked Then
                 frmDpLayout02.Close()
-            ElseIf rdoPrintOff03.Checked Then
+            ElseIf chkDpLayout03.Checked Then
                 frmDpLayout03.Close()
-            ElseIf rdoPrintOff04.Checked Then
+            ElseIf chkDpLayout04.Checked Then
                 frmDpLayout04.Close()
-            ElseIf rdoPrintOff05.Checked Then
+            ElseIf chkDpLayout05.Checked Then
                 frmDpLayout05.Close()
-            ElseIf rdoPrintOff06.Checked Then
+            ElseIf chkDpLayout06.Checked Then
                 frmDpLayout06.Close()
-            ElseIf rdoPrintOff07.Checked Then
+            ElseIf chkDpLayout07.Checked Then
                 frmDpLayout07.Close()
-            ElseIf rdoPrintOff08.Checked Then
+            ElseIf chkDpLayout08.Checked Then
                 frmDpLayout08.Close()
-            ElseIf rdoPrintOff09.Checked Then
+            ElseIf chkDpLayout09.Checked Then
                 frmDpLayout09.Close()
-            ElseIf rdoPrintOff10.Checked Then
+            ElseIf chkDpLayout10.Checked Then
                 frmDpLayout10.Close()
-            ElseIf rdoPrintOff11.Checked Then
+            ElseIf chkDpLayout11.Checked Then
                 frmDpLayout11.Close()
-            ElseIf rdoPrintOff12.Checked Then
+            ElseIf chkDpLayout12.Checked Then
                 frmDpLayout12.Close()
             End If
 
         ElseIf chkdgNum2.Checked = True Then
-            If rdoPrintOff00.Checked Then
+            If chkDpLayout00.Checked Then
                 frmDpLayoutB00.Close()
-            ElseIf rdoPrintOff01.Checked Then
+            ElseIf chkDpLayout01.Checked Then
                 frmDpLayoutB01.Close()
-            ElseIf rdoPrintOff02.Checked Then
+            ElseIf chkDpLayout02.Checked Then
                 frmDpLayoutB02.Close()
-            ElseIf rdoPrintOff03.Checked Then
+            ElseIf chkDpLayout03.Checked Then
                 frmDpLayoutB03.Close()
-            ElseIf rdoPrintOff04.Checked Then
+            ElseIf chkDpLayout04.Checked Then
                 frmDpLayoutB04.Close()
-            ElseIf rdoPrintOff06.Checked Then
+            ElseIf chkDpLayout06.Checked Then
                 frmDpLayoutB06.Close()
-            ElseIf rdoPrintOff07.Checked Then
+            ElseIf chkDpLayout07.Checked Then
                 frmDpLayoutB07.Close()
-            ElseIf rdoPrintOff09.Checked Then
+            ElseIf chkDpLayout09.Checked Then
                 frmDpLayoutB09.Close()
-            ElseIf rdoPrintOff10.Checked Then
+            ElseIf chkDpLayout10.Checked Then
                 frmDpLayout10.Close()
-            ElseIf rdoPrintOff11.Checked Then
+            ElseIf chkDpLayout11.Checked Then
                 frmDpLayout11.Close()
-            ElseIf rdoPrintOff12.Checked Then
+            ElseIf chkDpLayout12.Checked Then
                 frmDpLayout12.Close()
             End If
 
@@ -475,7 +475,7 @@ Partial Public Class frmInfoMain
 
         ' Layouts 13 to 24 go through selectedForm. The loop stops at the first checked radio.
         For i = 13 To 24
-            If rdoPrintOff(i).Checked Then
+            If chk(i).Checked Then
                 selectedForm.CloseForm()
                 Exit For
             End If

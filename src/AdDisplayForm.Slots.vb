@@ -1,0 +1,88 @@
+Imports DevComponents.DotNetBar
+
+Partial Public Class AdDisplayForm
+    ' The slots of the board (shared/slots.txt): group "A", slot n at index n - 1.
+    Private Function lblDname(Gubun As String) As IList(Of LabelX)
+        Select Case Gubun
+            Case "A"
+                Return {lblDnameA01, lblDnameA02, lblDnameA03, lblDnameA04, lblDnameA05,
+                lblDnameA06, lblDnameA07, lblDnameA08, lblDnameA09, lblDnameA10}
+        End Select
+        Return Nothing
+    End Function
+
+    Private Function lblDnum(Gubun As String) As IList(Of LabelX)
+        Select Case Gubun
+            Case "A"
+                Return {CodeLabelA01, SecondSlotNumberLabel, ThirdSlotNumberLabel, FourthSlotNumberLabel, FifthSlotNumberLabel,
+                SixthSlotNumberLabel, CodeLabelA07, CodeLabelA08, CodeLabelA09, CodeLabelA10}
+        End Select
+        Return Nothing
+    End Function
+
+    Private Function lblSayu(Gubun As String) As IList(Of LabelX)
+        Select Case Gubun
+            Case "A"
+                Return {ReasonLabelA01, SecondSlotDirectionLabel, ThirdSlotDirectionLabel, FourthSlotDirectionLabel, FifthSlotDirectionLabel,
+                SixthSlotDirectionLabel, ReasonLabelA07, ReasonLabelA08, ReasonLabelA09, ReasonLabelA10}
+        End Select
+        Return Nothing
+    End Function
+
+    Private Function pnl(Gubun As String) As IList(Of Panel)
+        Select Case Gubun
+            Case "A"
+                Return {RowPanelA01, SecondSlotPanel, ThirdSlotPanel, FourthSlotPanel, FifthSlotPanel,
+                SixthSlotPanel, RowPanelA07, RowPanelA08, RowPanelA09, RowPanelA10}
+        End Select
+        Return Nothing
+    End Function
+
+    Private Function pnljiningback(Gubun As String) As IList(Of PanelEx)
+        Select Case Gubun
+            Case "A"
+                Return {pnljiningbackA1, pnljiningbackA2, pnljiningbackA3, pnljiningbackA4, pnljiningbackA5,
+                pnljiningbackA6, pnljiningbackA7, pnljiningbackA8, pnljiningbackA9, pnljiningbackA10}
+        End Select
+        Return Nothing
+    End Function
+
+    Private Function lbljinIng(Gubun As String) As IList(Of LabelX)
+        Select Case Gubun
+            Case "A"
+                Return {lbljinIngA1, lbljinIngA2, lbljinIngA3, lbljinIngA4, lbljinIngA5,
+                lbljinIngA6, lbljinIngA7, lbljinIngA8, lbljinIngA9, lbljinIngA10}
+        End Select
+        Return Nothing
+    End Function
+
+    Private Function lbldaegi(ss As Integer) As IList(Of LabelX)
+        Select Case ss
+            Case 0
+                Return {DaegiLabel}
+        End Select
+        Return Nothing
+    End Function
+
+    Private Sub nullA()
+        ClearSlots(lbldaegi(0)(0), lblDname("A"), lblDnum("A"), lblSayu("A"), pnljiningback("A"))
+    End Sub
+
+    Private Sub sizeChange()
+        For Each g In {"A"}
+            SizeSlots(DIR, False, lblDname(g), lblDnum(g), lblSayu(g), lbljinIng(g))
+        Next
+        SizeTitles(DIR, False, lblHpName, {lblJinTitle1}, {lblJinTitleNum1}, {lbldaegitext1}, {lbldaegi(0)(0)})
+    End Sub
+
+    Private Sub sizeChangeCustom()
+        For Each g In {"A"}
+            SizeSlots(DIR, True, lblDname(g), lblDnum(g), lblSayu(g), lbljinIng(g))
+        Next
+        SizeTitles(DIR, True, lblHpName, {lblJinTitle1}, {lblJinTitleNum1}, {lbldaegitext1}, {lbldaegi(0)(0)})
+    End Sub
+
+    Private Sub InfoMentSetting(screens As Screen())
+        DisplayBoard.InfoMentSetting(DIR, screens, txtInfo, Timer2, btnclose, Function() escExit)
+    End Sub
+End Class

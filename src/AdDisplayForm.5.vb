@@ -232,6 +232,7 @@ Partial Public Class AdDisplayForm
     Public Sub CloseForm() Implements cspModels.IConfigurableForm.CloseForm
         ' Errors raised while closing are swallowed, so the host's call always returns.
         Try
+            escExit = True
             Me.Close()
         Catch ex As Exception
 

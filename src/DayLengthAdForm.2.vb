@@ -17,8 +17,8 @@ Partial Public Class DayLengthAdForm
     Friend WithEvents AxWindowsMediaPlayer1 As AxWMPLib.AxWindowsMediaPlayer
 
     Public Property escExit As Boolean
-    Private Property JDQuery As JdQuery
-    Private _gateway As DataQuery
+    Private Property JDQuery As New JdQuery
+    Private _gateway As New DataQuery
 
     ''' <summary>
     ''' This is a private wrapper over _gateway, so both names refer to the same instance.

@@ -243,6 +243,7 @@ Partial Public Class DayLengthAdForm
     Public Sub CloseForm() Implements IConfigurableForm.CloseForm
 
         Try
+            escExit = True
             Me.Close()
 
 

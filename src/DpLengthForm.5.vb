@@ -231,6 +231,7 @@ Partial Public Class DpLengthForm
 
     Public Sub CloseForm() Implements IConfigurableForm.CloseForm
         Try
+            escExit = True
             Me.Close()
         Catch ex As Exception
             'this exception serves as a double check for the internal workings of your code

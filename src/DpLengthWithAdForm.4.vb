@@ -230,6 +230,7 @@ Partial Public Class DpLengthWithAdForm
     ''' </summary>
     Public Sub CloseForm() Implements IConfigurableForm.CloseForm
         Try
+            escExit = True
             Me.Close()
         Catch ex As Exception
         End Try

@@ -14,6 +14,7 @@ Module modInfo
         ' The connection is loaded before the form opens, so that frmInfoMain can query right
         ' away.
         DbConLoad(True)
+        Call New clsInfo(myCon).JcCreatr(WSREC.DBDir, "jinryoclose")
         ' This test user gets every permission flag set to "1".
         Dim cUsrR As userRecord '관리 게시판 권한 관련
         cUsrR.ID = "z"

@@ -6,6 +6,11 @@ Partial Public Class frmDpLayout03
 
 #End Region
 
+    ''' <summary>Closed by the settings screen or by itself: the notice loop in Load ends.</summary>
+    Private Sub frmDpLayout03_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        escExit = True
+    End Sub
+
     ''' <summary>
     ''' Escape only reaches this handler when the form itself gets the key, or when KeyPreview is on
     ''' while a child control has focus.

@@ -12,6 +12,7 @@ Public Class frmDpLayout10
     Dim isOpenForm As Boolean = False
 
     Private Sub frmDpLayout10_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        escExit = True
         VideoGrabber1.Stop()
         VideoGrabber1.ClosePlayer()
         AxWindowsMediaPlayer1.close()

@@ -25,6 +25,7 @@ Public Class frmDpLayout12
     End Function
 
     Private Sub frmDpLayout12_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        escExit = True
         '영상재생 멈추고 닫기
         VideoGrabber1.Stop()
         VideoGrabber1.ClosePlayer()

@@ -8,7 +8,7 @@ Partial Public Class frmDpLengthWithOutAD01
 
     Public myConValue As Object
 
-	Private Property JDQuery As JdQuery
+	Private Property JDQuery As New JdQuery
 
 	Private Property DataQuery As DataQuery
 		Get

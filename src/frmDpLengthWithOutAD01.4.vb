@@ -195,6 +195,7 @@ Partial Public Class frmDpLengthWithOutAD01
     ''' </summary>
     Public Sub CloseForm() Implements IConfigurableForm.CloseForm
         Try
+            escExit = True
             Me.Close()
         Catch ex As Exception
 

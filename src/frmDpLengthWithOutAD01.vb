@@ -75,7 +75,7 @@ Partial Public Class frmDpLengthWithOutAD01
   ''' This is also Nothing until a ReDim or an assignment sizes it.
   ''' </summary>
   Dim daegirotations() As Integer
-  Dim _doctorRepository As DataQuery
+  Dim _doctorRepository As New DataQuery
 
   ''' <summary>
   ''' Being Public, other forms can read or set this flag directly.

@@ -8,8 +8,8 @@ Partial Public Class frmDpLengthWithOutAD02
     Inherits Form
     Implements IConfigurableForm
 
-    Private Property QueueQuery As JdQuery
-    Private Property DisplayQueue As DataQuery
+    Private Property QueueQuery As New JdQuery
+    Private Property DisplayQueue As New DataQuery
 
     ''' <summary>
     ''' Redraws the queue zone for the current page and sub-page, then advances the paging state for

@@ -209,6 +209,7 @@ Partial Public Class frmDpLengthWithOutAD02
     Public Sub CloseForm() Implements IConfigurableForm.CloseForm
         ' Any exception from Close is swallowed, so callers get no signal that closing failed.
         Try
+            escExit = True
             Me.Close()
 
         Catch ex As Exception

@@ -180,6 +180,7 @@ Partial Public Class frmDpLengthWithOutAD04
     ''' </summary>
     Public Sub CloseForm() Implements IConfigurableForm.CloseForm
         Try
+            escExit = True
             Me.Close()
         Catch ex As Exception
         End Try

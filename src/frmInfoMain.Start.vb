@@ -30,23 +30,27 @@ Partial Public Class frmInfoMain
         btnVideoVol.Enabled = True
 
         Dim layout = CInt(Val(col("ds_dpconfig")))
+        ' Under Mono, Show throws on a display closed while its Load still ran its notice loop.
         If layout >= 21 Then
-            DpLengthDisPlay(New dpModel With {
-                .computer = col("ds_computer"), .ophHospital = col("ds_etc6"), .dpway = Val(col("ds_dpway")),
-                .dpdgNum = Val(col("ds_daeginum")), .dpconfig = layout, .dpuse = Val(col("ds_dpuse")),
-                .dSpeed = Val(col("ds_dspeed")), .dFont = col("ds_dfont"), .dFontSize = col("ds_etc4"),
-                .dskin = Val(col("ds_dskin")), .AneSpeed = Val(col("ds_infospeed")),
-                .fColorR = Val(col("ds_infofcolorR")), .fColorG = Val(col("ds_infofcolorG")), .fColorB = Val(col("ds_infofcolorB")),
-                .infofbold = Val(col("ds_infofbold")), .infofSize = Val(col("ds_infofsize")), .infofont = col("ds_infofont"),
-                .boryu = col("ds_boryu"), .Sayu = col("ds_etc2"), .nameprotect = Val(col("ds_nameprotect")),
-                .dgsound = col("ds_dgsound"), .dgCallUp = col("ds_etc3"), .tvVol = col("ds_tvVol"),
-                .tvDevice = Val(col("ds_tvDevice")), .videofpath = col("ds_videofpath"), .videofile = col("ds_videofile"),
-                .videofpath2 = col("ds_videofpath2"), .videofile2 = col("ds_videofile2"), .videovoloume = col("ds_videovolume"),
-                .vimg1 = img("ds_vimg1"), .vimg2 = img("ds_vimg2"), .vimg3 = img("ds_vimg3"), .vimg4 = img("ds_vimg4"), .vimg5 = img("ds_vimg5"),
-                .dfontsizechg = col("ds_dfontsizechg"), .dfonthpname = col("ds_dfonthpname"), .dfontjinnum = col("ds_dfontjinnum"),
-                .dfontjintitle = col("ds_dfontjintitle"), .dfontdnum = col("ds_dfontdnum"), .dfontdname = col("ds_dfontdname"),
-                .dfontsayu = col("ds_dfontsayu"), .dfontjining = col("ds_dfontjining"), .dfontdaegitext = col("ds_dfontdaegitext"),
-                .dfontdaegimyung = col("ds_dfontdaegimyung")})
+            Try
+                DpLengthDisPlay(New dpModel With {
+                    .computer = col("ds_computer"), .ophHospital = col("ds_etc6"), .dpway = Val(col("ds_dpway")),
+                    .dpdgNum = Val(col("ds_daeginum")), .dpconfig = layout, .dpuse = Val(col("ds_dpuse")),
+                    .dSpeed = Val(col("ds_dspeed")), .dFont = col("ds_dfont"), .dFontSize = col("ds_etc4"),
+                    .dskin = Val(col("ds_dskin")), .AneSpeed = Val(col("ds_infospeed")),
+                    .fColorR = Val(col("ds_infofcolorR")), .fColorG = Val(col("ds_infofcolorG")), .fColorB = Val(col("ds_infofcolorB")),
+                    .infofbold = Val(col("ds_infofbold")), .infofSize = Val(col("ds_infofsize")), .infofont = col("ds_infofont"),
+                    .boryu = col("ds_boryu"), .Sayu = col("ds_etc2"), .nameprotect = Val(col("ds_nameprotect")),
+                    .dgsound = col("ds_dgsound"), .dgCallUp = col("ds_etc3"), .tvVol = col("ds_tvVol"),
+                    .tvDevice = Val(col("ds_tvDevice")), .videofpath = col("ds_videofpath"), .videofile = col("ds_videofile"),
+                    .videofpath2 = col("ds_videofpath2"), .videofile2 = col("ds_videofile2"), .videovoloume = col("ds_videovolume"),
+                    .vimg1 = img("ds_vimg1"), .vimg2 = img("ds_vimg2"), .vimg3 = img("ds_vimg3"), .vimg4 = img("ds_vimg4"), .vimg5 = img("ds_vimg5"),
+                    .dfontsizechg = col("ds_dfontsizechg"), .dfonthpname = col("ds_dfonthpname"), .dfontjinnum = col("ds_dfontjinnum"),
+                    .dfontjintitle = col("ds_dfontjintitle"), .dfontdnum = col("ds_dfontdnum"), .dfontdname = col("ds_dfontdname"),
+                    .dfontsayu = col("ds_dfontsayu"), .dfontjining = col("ds_dfontjining"), .dfontdaegitext = col("ds_dfontdaegitext"),
+                    .dfontdaegimyung = col("ds_dfontdaegimyung")})
+            Catch ex As ObjectDisposedException
+            End Try
             Exit Sub
         End If
 
@@ -112,6 +116,10 @@ Partial Public Class frmInfoMain
             grabber = CType(frm, frmDpLayout12).VideoGrabber1
         End If
         If grabber IsNot Nothing Then grabber.VideoDevice = Val(col("ds_tvDevice"))
-        frm.Show(Me)
+        AddHandler frm.Disposed, AddressOf OnFormBEnded
+        Try
+            frm.Show(Me)
+        Catch ex As ObjectDisposedException
+        End Try
     End Sub
 End Class

@@ -110,6 +110,8 @@ Module modInfo
         sSql = sSql & " ds_tvDevice VARCHAR(10), "
         sSql = sSql & " ds_videofpath TEXT, "
         sSql = sSql & " ds_videofile VARCHAR(255), "
+        sSql = sSql & " ds_videofpath2 TEXT NOT NULL, "
+        sSql = sSql & " ds_videofile2 VARCHAR(255) NOT NULL, "
         sSql = sSql & " ds_videovolume VARCHAR(10), "
         sSql = sSql & " ds_cmbadimg VARCHAR(10), "
         sSql = sSql & " ds_vimg1 MEDIUMBLOB NOT NULL, "
@@ -136,6 +138,11 @@ Module modInfo
         ' ds_etc4 is the only etc column with a default, '15'.
         sSql = sSql & " ds_etc4 VARCHAR(255) NOT NULL DEFAULT '15', "
         sSql = sSql & " ds_etc5 VARCHAR(255), "
+        sSql = sSql & " ds_etc6 VARCHAR(255) NOT NULL, "
+        sSql = sSql & " ds_etc7 VARCHAR(255), "
+        sSql = sSql & " ds_etc8 VARCHAR(255), "
+        sSql = sSql & " ds_etc9 VARCHAR(255), "
+        sSql = sSql & " ds_etc10 VARCHAR(255), "
         sSql = sSql & " PRIMARY KEY(ds_computer)) "
         If WSREC.DBEtc = "4" Then
             sSql = sSql & " ENGINE=Aria, Row_Format=Page, Transactional=0 "

@@ -329,6 +329,7 @@ Partial Public Class frmInfoMain
                 If My_SELECT(Connection, Sql, WSREC.DBDir).Rows.Count = 0 Then
                     cmbComputer.Items.Add(myComName)
                 End If
+                firstChk = True
                 cmbComputer.Text = myComName
             End If
 

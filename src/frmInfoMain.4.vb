@@ -283,7 +283,7 @@ Partial Public Class frmInfoMain
         Application.Exit()
     End Sub
 
-    Private Sub chkDpLayout01_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkDpLayout01_CheckedChanged(sender As Object, e As EventArgs) Handles chkDpLayout00.CheckedChanged, chkDpLayout01.CheckedChanged, chkDpLayout02.CheckedChanged, chkDpLayout03.CheckedChanged, chkDpLayout11.CheckedChanged, chkDpLayout12.CheckedChanged
         ' Layout 00 forces vertical mode and the second waiting-number option and locks the first.
         ' Unchecking it releases the lock but leaves chkdgNum2 checked.
         If chkDpLayout00.Checked = True Then

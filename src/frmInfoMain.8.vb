@@ -387,7 +387,7 @@ Partial Public Class frmInfoMain
     ''' Custom sizes are preset only when vertical is checked while layout 00 is checked. With any
     ''' other layout, checking vertical changes nothing here.
     ''' </summary>
-    Private Sub chkVertical_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub chkVertical_CheckedChanged(sender As Object, e As EventArgs) Handles chkVertical.CheckedChanged, chkDpLayout00.CheckedChanged
         If chkVertical.Checked = True Then
             If chkDpLayout00.Checked = True Then
                 chkdFontCustom.Checked = True

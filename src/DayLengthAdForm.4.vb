@@ -59,11 +59,11 @@ Partial Public Class DayLengthAdForm
                         pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
 
                         If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then
-                            lbljinIng(alpha)(num - 1).Text = "촬영완료"
+                            lbljinIng(alpha)(pNum).Text = "촬영완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
-                            lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
-                            lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            lbljinIng(alpha)(pNum).Text = "검사완료"
                         End If
 
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
@@ -99,11 +99,11 @@ Partial Public Class DayLengthAdForm
                         pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
 
                         If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then
-                            lbljinIng(alpha)(num - 1).Text = "촬영완료"
+                            lbljinIng(alpha)(pNum).Text = "촬영완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
-                            lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
-                            lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            lbljinIng(alpha)(pNum).Text = "검사완료"
                         End If
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
                         pnljiningback(alpha)(pNum).Visible = True

@@ -28,6 +28,12 @@ Friend Module DisplayBoard
         Loop Until ended()
     End Sub
 
+    ''' <summary>The clock of a board (its Timer1).</summary>
+    Sub ShowClock(lblTime As Control, lblDate As Control)
+        lblTime.Text = Format(DateTime.Now, FormatDateTime(DateTime.Now, DateFormat.LongTime))
+        lblDate.Text = Format(DateTime.Now, "yyyy-MM-dd")
+    End Sub
+
     ''' <summary>Empties a group of slots and sets its waiting count to 0.</summary>
     Sub ClearSlots(count As LabelX, names As IList(Of LabelX), nums As IList(Of LabelX), reasons As IList(Of LabelX), badges As IList(Of PanelEx))
         count.Text = 0

@@ -97,4 +97,21 @@ Partial Public Class DpLengthWithAdForm
     Private Sub InfoMentSetting(screens As Screen())
         DisplayBoard.InfoMentSetting(DIR, screens, txtInfo, Timer2, btnclose, Function() escExit)
     End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        ShowClock(lblTime, lblDate)
+    End Sub
+
+    Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
+        showDaegiDisplay()
+    End Sub
+
+    Private Sub Timer3_Tick(sender As Object, e As EventArgs) Handles Timer3.Tick
+        JDpopupchk()
+    End Sub
+
+    Private Sub Timer_img1_Tick(sender As Object, e As EventArgs) Handles Timer_img1.Tick
+        imgTimechk += 1
+        pb_adimgtime()
+    End Sub
 End Class

@@ -342,7 +342,7 @@ Partial Public Class frmDpLengthWithOutAD01
 					fPopup.di.realName = sName
                 End If
             Next
-			fPopup = Nothing
+			If Trim(DIR.dgCallUp & "") = "1" Or query1.Last().Etc5 = "A" Then fPopup.Show()
 
 			Call showDaegiDisplay()
 

@@ -75,11 +75,11 @@ Partial Public Class frmDpLengthWithOutAD01
                             Me.pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
 
                             If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then     '01  	촬영완료
-                                Me.lbljinIng(alpha)(num - 1).Text = "촬영완료"
+                                Me.lbljinIng(alpha)(pNum).Text = "촬영완료"
                             ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then   '11  	검사완료
-                                Me.lbljinIng(alpha)(num - 1).Text = "검사완료"
+                                Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                             ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then   '10  	검사완료
-                                Me.lbljinIng(alpha)(num - 1).Text = "검사완료"
+                                Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                             End If
 
 
@@ -125,11 +125,11 @@ Partial Public Class frmDpLengthWithOutAD01
                         Me.pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
 
                         If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then     '01  	촬영완료
-                            Me.lbljinIng(alpha)(num - 1).Text = "촬영완료"
+                            Me.lbljinIng(alpha)(pNum).Text = "촬영완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then   '11  	검사완료
-                            Me.lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then   '10  	검사완료
-                            Me.lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                         End If
 
 

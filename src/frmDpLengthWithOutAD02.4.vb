@@ -307,7 +307,7 @@ aNext:
                     NewChoiceCall.di.realName = chkName
                 End If
             Next
-            NewChoiceCall = Nothing
+            If Trim(DIR.dgCallUp & "") = "1" Or chckPlace = "A" Then NewChoiceCall.Show()
 
             showDaegiDisplay()
 

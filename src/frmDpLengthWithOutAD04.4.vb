@@ -376,7 +376,7 @@ NextPage:
                 End If
             Next
 
-            posF = Nothing
+            If Trim(DIR.dgCallUp & "") = "1" Or rtns.Last().Etc5 = "A" Then posF.Show()
             ' The queue is redrawn before the patient is marked, so the board reflects the new
             ' call.
             showDaegiDisplay()

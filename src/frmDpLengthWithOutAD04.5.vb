@@ -68,11 +68,11 @@ Partial Public Class frmDpLengthWithOutAD04
                         Me.pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromArgb(96, 106, 25)
                         Me.pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
                         If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then
-                            Me.lbljinIng(alpha)(num - 1).Text = "촬영완료"
+                            Me.lbljinIng(alpha)(pNum).Text = "촬영완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
-                            Me.lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
-                            Me.lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                         End If
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then  '예약인 경우
                         Me.pnljiningback(alpha)(pNum).Visible = True
@@ -106,11 +106,11 @@ Partial Public Class frmDpLengthWithOutAD04
                         Me.pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromArgb(96, 106, 25)
                         Me.pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
                         If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then
-                            Me.lbljinIng(alpha)(num - 1).Text = "촬영완료"
+                            Me.lbljinIng(alpha)(pNum).Text = "촬영완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
-                            Me.lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
-                            Me.lbljinIng(alpha)(num - 1).Text = "검사완료"
+                            Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                         End If
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
                         Me.pnljiningback(alpha)(pNum).Visible = True

@@ -1,5 +1,4 @@
 Imports pelnodexModCommon.modCommon
-Imports Dapper
 
 ''' <summary>Which queue order a display uses: 안과 (eye clinic) lists jd_gubun rows first.</summary>
 Public Enum EnumInfo
@@ -20,15 +19,11 @@ Public Class DataQuery
     ''' ds_etc5 ("room,A/room,B/..."); hasStatus is False in kiosk mode or when no status is saved.
     ''' </summary>
     Public Function DoctorSQstr(kiosk As Boolean, computer As String, ByRef codes() As String, ByRef hasStatus As Boolean) As String()
-        Dim dt = My_SELECT(myCon, " SELECT ds_etc1, ds_etc5 FROM displayset WHERE ds_computer = '" & Replace(SqlStrMore(computer & ""), "'", "''") & "' ", WSREC.DBDir)
-        If dt.Rows.Count = 0 Then
-            codes = New String() {}
-            hasStatus = False
-            Return New String() {}
-        End If
-        codes = (dt.Rows(0)("ds_etc1") & "").Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+        Dim saved = My_SELECT(myCon, " SELECT ds_computer, ds_etc1, ds_etc5 FROM displayset ", WSREC.DBDir).AsEnumerable().
+            FirstOrDefault(Function(r) r("ds_computer") & "" = computer)
+        codes = If(saved Is Nothing, "", saved("ds_etc1") & "").Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
         Dim status As New Dictionary(Of String, String)
-        For Each entry In (dt.Rows(0)("ds_etc5") & "").Split(New Char() {"/"c}, StringSplitOptions.RemoveEmptyEntries)
+        For Each entry In If(saved Is Nothing, "", saved("ds_etc5") & "").Split(New Char() {"/"c}, StringSplitOptions.RemoveEmptyEntries)
             Dim parts = entry.Split(","c)
             If parts.Length = 2 Then status(parts(0).Trim) = parts(1).Trim
         Next
@@ -36,19 +31,18 @@ Public Class DataQuery
         Return codes.Select(Function(c) If(status.ContainsKey(c), status(c), "D")).ToArray()
     End Function
 
-    ''' <summary>doctor_code and doctor_myung of the given rooms that are active on ymd, in the order of codes.</summary>
+    ''' <summary>
+    ''' doctor_code and doctor_myung of the given rooms that are active on ymd (started by then, not
+    ''' stopped before, doctor_etc3 not '1'; the newest start of a code first), in the order of codes.
+    ''' </summary>
     Public Function DoctorQuery(ymd As String, codes() As String) As DataTable
-        Dim found As New DataTable
-        If codes IsNot Nothing AndAlso codes.Length > 0 Then
-            Dim sql = " SELECT doctor_code, doctor_myung FROM doctor WHERE ((doctor_jungji = '' AND doctor_ymd <= @Ymd) OR (doctor_jungji <> '' AND doctor_ymd <= @Ymd AND doctor_jungji >= @Ymd)) AND doctor_etc3 <> '1' AND doctor_code IN @Codes ORDER BY doctor_code ASC, doctor_ymd DESC "
-            If UCase(myCon.Database) <> UCase(WSREC.DBDir) Then myCon.ChangeDatabase(WSREC.DBDir)
-            found.Load(SqlMapper.ExecuteReader(CType(myCon, IDbConnection), sql, New With {.Ymd = ymd, .Codes = codes}))
-        End If
+        Dim doctors = My_SELECT(myCon, " SELECT doctor_code, doctor_myung, doctor_ymd, doctor_jungji, doctor_etc3 FROM doctor ORDER BY doctor_code ASC, doctor_ymd DESC ", WSREC.DBDir).AsEnumerable().
+            Where(Function(r) r("doctor_ymd") & "" <= ymd AndAlso (r("doctor_jungji") & "" = "" OrElse r("doctor_jungji") & "" >= ymd) AndAlso r("doctor_etc3") & "" <> "1").ToList()
         Dim result As New DataTable
         result.Columns.Add("doctor_code")
         result.Columns.Add("doctor_myung")
         For Each code In If(codes, New String() {})
-            Dim row = found.AsEnumerable().FirstOrDefault(Function(r) r("doctor_code") & "" = code)
+            Dim row = doctors.FirstOrDefault(Function(r) r("doctor_code") & "" = code)
             If row IsNot Nothing Then result.Rows.Add(row("doctor_code"), row("doctor_myung"))
         Next
         Return result

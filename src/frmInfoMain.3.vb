@@ -116,7 +116,7 @@ Partial Public Class frmInfoMain
     ''' Loads column and index rows for one table into _schemaTable. Repeated calls add more rows
     ''' instead of replacing them.
     ''' </summary>
-    Sub TablesSchema_SetDataTable(myCon As MySqlConnection, Database As String, Tables As String)
+    Sub TablesSchema_SetDataTable(myCon As Object, Database As String, Tables As String)
         Dim Sql As String
         Dim dT As DataTable
 

@@ -460,8 +460,7 @@ Partial Public Class frmInfoMain
         ' True asks for confirmation and reports success; False saves with no prompt or message.
         If settings = True Then
             If Msg(Computer & " 컴퓨터 설정으로 저장이 됩니다. 저장하시겠습니까?", MessageBoxButtons.YesNo) = DialogResult.Yes Then
-                Saves(Computer)
-                Msg("대기자 디스플레이 설정이 저장되었습니다. ")
+                If Saves(Computer) Then Msg("대기자 디스플레이 설정이 저장되었습니다. ")
             End If
         Else
             Saves(Computer)

@@ -6,7 +6,7 @@ Imports System.Drawing.Imaging
 Partial Public Class frmInfoMain
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Public Sub Saves(ByVal computer As String)
+    Public Function Saves(ByVal computer As String) As Boolean
         computer = SqlStrMore(computer, 0)
         Dim OphCheck As String '안과검진 
         Dim dgSingle As Integer
@@ -113,7 +113,7 @@ Partial Public Class frmInfoMain
             If dpF_A = "" Or dpF_B = "" Or dpF_C = "" Or dpF_D = "" Or dpF_E = "" Or
                    dpF_F = "" Or dpF_G = "" Or dpF_Hh = "" Or dpF_I = "" Then
                 Msg("커스텀 숫자는 전부 넣으셔야 합니다.!!")
-                Exit Sub
+                Exit Function
             End If
         Else
             dpFontCustom = "0"
@@ -429,8 +429,8 @@ Partial Public Class frmInfoMain
         '대기화면 번호 ( chkDp ) > 21번 이상이면 신경정신과 부서 사용이다. 
         My_EXECUTE(Connection, query, WSREC.DBDir)
         btnOpen.Enabled = True
-
-    End Sub
+        Return True
+    End Function
 
     Private Shared Function ImageToBytes(ByVal bmp As Bitmap, ByVal imgFormat As ImageFormat) As Byte()
         Dim bytes As Byte()

@@ -401,10 +401,9 @@ Partial Public Class frmInfoMain
                         sld_tv.Value = drow("ds_tvVol")
 
                         '//tv 컨트롤 선택
-                        AssignListToComboBox(cmbVideodevice, VideoGrabber.VideoDevices, VideoGrabber.VideoDevice, 0)
                         ' The stored value is a position in the device list as it was filled just
                         ' above. It names the same device only while that list keeps its order.
-                        cmbVideodevice.SelectedIndex = drow("ds_tvDevice")
+                        AssignListToComboBox(cmbVideodevice, VideoGrabber.VideoDevices, CInt(drow("ds_tvDevice")), 0)
 
                         txtVideok.Text = drow("ds_videofpath")
                         txtVideoFile.Text = drow("ds_videofile")

@@ -284,10 +284,9 @@ Partial Public Class frmInfoMain
             sprAneListShow()
 
             sld_tv.Value = DR("ds_tvVol")
-            ' The device list must be filled before the stored index is applied. The index has to
-            ' be below the number of devices found on this computer.
-            AssignListToComboBox(cmbVideodevice, VideoGrabber.VideoDevices, VideoGrabber.VideoDevice, 0)
-            cmbVideodevice.SelectedIndex = DR("ds_tvDevice")
+            ' The device list is filled and the stored index applied together; an index with no
+            ' device on this computer leaves none chosen.
+            AssignListToComboBox(cmbVideodevice, VideoGrabber.VideoDevices, CInt(DR("ds_tvDevice")), 0)
 
             '/// 동영상 경로
             txtVideok.Text = DR("ds_videofpath")

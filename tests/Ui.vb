@@ -96,4 +96,121 @@ Public Module Ui
         Pump(300)
         Return f
     End Function
+
+    ''' <summary>Pumps messages until condition holds or ms pass; returns whether it held.</summary>
+    Public Function PumpUntil(condition As Func(Of Boolean), ms As Integer) As Boolean
+        Dim until = Date.Now.AddMilliseconds(ms)
+        Do Until condition()
+            If Date.Now > until Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Runs body and returns what note read from each visible form of type T while body ran. The
+    ''' forms are read on every message and on a 1 ms timer, so also from a DoEvents inside a form that
+    ''' blocks or closes at once.
+    ''' </summary>
+    Public Function Seen(Of T As Form)(note As Func(Of T, String), body As Action) As List(Of String)
+        Dim notes As New List(Of String)
+        Dim look As New Looker With {.Look = Sub()
+                                                 For Each f In Application.OpenForms.OfType(Of T)().Where(Function(x) x.Visible AndAlso Not x.IsDisposed).ToList()
+                                                     Dim n = note(f)
+                                                     If Not notes.Contains(n) Then notes.Add(n)
+                                                 Next
+                                             End Sub}
+        Dim ticks As New Timer With {.Interval = 1}
+        AddHandler ticks.Tick, Sub() look.Look()
+        Application.AddMessageFilter(look)
+        ticks.Start()
+        Try
+            body()
+        Finally
+            ticks.Dispose()
+            Application.RemoveMessageFilter(look)
+        End Try
+        Return notes
+    End Function
+
+    Private Class Looker
+        Implements IMessageFilter
+        Public Look As Action
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Look()
+            Return False
+        End Function
+    End Class
+
+    ''' <summary>A non-public field of target (what a stand-in was told, or a form's own flag).</summary>
+    Public Function Field(target As Object, name As String) As Object
+        Dim t = target.GetType()
+        Do Until t Is Nothing
+            Dim fi = t.GetField(name, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance)
+            If fi IsNot Nothing Then Return fi.GetValue(target)
+            t = t.BaseType
+        Loop
+        Throw New MissingFieldException(target.GetType().Name, name)
+    End Function
+
+    ''' <summary>
+    ''' Runs the member of target that a person's action runs (a control's protected On... method,
+    ''' e.g. OnLeave or OnCellMouseClick, or a Friend PerformClick), public or not, found by name and
+    ''' argument count.
+    ''' </summary>
+    Public Sub Fire(target As Object, method As String, ParamArray args As Object())
+        Dim m = target.GetType().GetMethods(BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).
+            First(Function(x) x.Name = method AndAlso x.GetParameters().Length = args.Length)
+        Try
+            m.Invoke(target, args)
+        Catch ex As TargetInvocationException
+            Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
+        End Try
+    End Sub
+
+    ''' <summary>A key pressed on control: KeyDown, KeyPress with its character (unless KeyDown suppressed it), KeyUp.</summary>
+    Public Sub Press(control As Control, key As Keys)
+        Dim down As New KeyEventArgs(key)
+        Fire(control, "OnKeyDown", down)
+        If Not down.SuppressKeyPress Then Fire(control, "OnKeyPress", New KeyPressEventArgs(ChrW(key And Keys.KeyCode)))
+        Fire(control, "OnKeyUp", New KeyEventArgs(key))
+    End Sub
+
+    ''' <summary>
+    ''' A left click (clicks 2: a double click) on a cell of a grid that is or hosts a DataGridView;
+    ''' the cell becomes the current one first. Row -1 clicks the column header.
+    ''' </summary>
+    Public Sub ClickCell(grid As Control, row As Integer, column As Integer, Optional clicks As Integer = 1)
+        Dim view = If(TryCast(grid, DataGridView), grid.Controls.OfType(Of DataGridView)().First())
+        Dim e As New DataGridViewCellMouseEventArgs(column, row, 1, 1, New MouseEventArgs(MouseButtons.Left, clicks, 1, 1, 0))
+        If row < 0 Then
+            Fire(view, "OnColumnHeaderMouseClick", e)
+            Exit Sub
+        End If
+        view.CurrentCell = view.Rows(row).Cells(column)
+        Fire(view, "OnCellMouseClick", e)
+        If clicks = 2 Then Fire(view, "OnCellMouseDoubleClick", e)
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next file dialog the program opens within 10 s (Mono draws it as a form of its own)
+    ''' as a person does: types path as the file name and presses its Open button.
+    ''' </summary>
+    Public Sub PickFile(path As String)
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Dim wait As New Timer With {.Interval = 50}
+        Dim until = Date.Now.AddSeconds(10)
+        AddHandler wait.Tick, Sub()
+                                  Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "DialogForm" AndAlso x.Visible)
+                                  If box Is Nothing AndAlso Date.Now < until Then Exit Sub
+                                  wait.Stop()
+                                  If box Is Nothing Then Exit Sub
+                                  Dim dialog = box.GetType().GetField("owner", flags).GetValue(box)
+                                  CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), Control).Text = path
+                                  CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+                              End Sub
+        wait.Start()
+    End Sub
 End Module

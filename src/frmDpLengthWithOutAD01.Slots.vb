@@ -91,6 +91,15 @@ Partial Public Class frmDpLengthWithOutAD01
         DisplayBoard.InfoMentSetting(DIR, screens, txtInfo, Timer2, btnclose, Function() escExit)
     End Sub
 
+    ' Closing the board disposes its timers with it.
+    Protected Overrides Sub Dispose(disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then components.Dispose()
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ShowClock(lblTime, lblDate)
     End Sub

@@ -11,7 +11,7 @@ Public Class OdbcTests
         Dim mysql = myCon
         Dim odbcFolder = Path.Combine(Path.GetTempPath(), "clsinfo-odbc")
         Directory.CreateDirectory(odbcFolder)
-        File.WriteAllText(Path.Combine(odbcFolder, "dbcon.ini"), File.ReadAllText(Path.Combine(modCommon.BasePath, "dbcon.ini")).Replace("driver=4", "driver=3"))
+        File.WriteAllText(Path.Combine(odbcFolder, "dbcon.ini"), File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "dbcon.ini")).Replace("driver=4", "driver=3"))
         Dim basePath = modCommon.BasePath
         modCommon.BasePath = odbcFolder
         Try

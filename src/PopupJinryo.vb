@@ -44,37 +44,37 @@ Public Class PopupJinryo
                         myOpenForm = Application.OpenForms.Item("DayLengthAdForm")
 
                     Case "22"
-                        myOpenForm = Application.OpenForms.Item("DpLengthWithAdForm")
+                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD02")
 
                     Case "23"
-                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD03")
+                        myOpenForm = Application.OpenForms.Item("DayLengthAdForm")
 
                     Case "24"
-                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD04")
+                        myOpenForm = Application.OpenForms.Item("DayLengthAdForm")
 
                     Case "25"
-                        myOpenForm = Application.OpenForms.Item("AdDisplayForm")
+                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD05")
 
                     Case "26"
-                        myOpenForm = Application.OpenForms.Item("DpLengthForm")
+                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD06")
 
                     Case "27"
-                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD07")
+                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD05")
 
                     Case "28"
-                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD08")
+                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD05")
 
                     Case "29"
-                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD09")
+                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithOutAD01")
 
                     Case "30"
-                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD10")
+                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithOutAD02")
 
                     Case "31"
-                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD11")
+                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithOutAD04")
 
                     Case "32"
-                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithAD12")
+                        myOpenForm = Application.OpenForms.Item("frmDpLengthWithOutAD04")
                     Case Else
 
                 End Select

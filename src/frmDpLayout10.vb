@@ -59,9 +59,11 @@ Public Class frmDpLayout10
                 If pnl_video2.Visible = True Then
                     AxWindowsMediaPlayer1.uiMode = "none"
                 End If
+                Play({DIR.videofpath, DIR.videofpath2}, Val(DIR.videovolume) * 0.02)
             Case 3
                 pnl_video3.Visible = True
                 pnl_video3.Dock = DockStyle.Fill
+                If {DIR.vimg1, DIR.vimg2, DIR.vimg3, DIR.vimg4, DIR.vimg5}.Any(Function(i) i IsNot Nothing) Then pb_adimgtime()
         End Select
 
         '자막뿌려주기

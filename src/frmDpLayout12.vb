@@ -91,10 +91,12 @@ Public Class frmDpLayout12
 
                 pnl_video3.Visible = True
                 pnl_video3.Dock = DockStyle.Fill
+                Play({DIR.videofpath, DIR.videofpath2}, Val(DIR.videovolume) * 0.02)
             Case 3
                 pnl_video3.Visible = True
                 pnl_video3.Dock = DockStyle.Fill
         End Select
+        pb_adimgtime()
 
 
         '--환자 안내멘트 출력

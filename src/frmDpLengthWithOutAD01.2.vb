@@ -290,7 +290,7 @@ Partial Public Class frmDpLengthWithOutAD01
                AND jd_time = @jdTime
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
-            DpExecute(mycon, mySql, New With {.Chart = myChart, .jdTime = myTime, .Ymd = ymd}, "cs2002")
+            DpExecute(mycon, mySql, New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = ymd}, "cs2002")
         End If
 
         'jd에 대기환자가 있는지 확인
@@ -351,6 +351,7 @@ Partial Public Class frmDpLengthWithOutAD01
                WHERE jd_chart = @Chart
                AND jd_time = @jdTime "
             DpExecute(mycon, mySql, New With {.Chart = myChart, .jdTime = myTime}, "cs2002")
+            DIR.chart = myChart : DIR.jdTime = myTime
 
         End If
         '--------------------------------------------------------------

@@ -252,7 +252,7 @@ aNext:
                AND jd_time = @jdTime
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
-            DpExecute(mycon, ChkDeleteJIC, New With {.Chart = chkChart, .jdTime = chkTime, .Ymd = yymmdd}, "cs2002")
+            DpExecute(mycon, ChkDeleteJIC, New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = yymmdd}, "cs2002")
         End If
 
         ' Called visits (jd_check '3') from today that have not been flagged yet, where jd_etc5 is
@@ -318,6 +318,7 @@ aNext:
                WHERE jd_chart = @Chart
                AND jd_time = @jdTime "
             DpExecute(mycon, ChkDeleteJIC, New With {.Chart = chkChart, .jdTime = chkTime}, "cs2002")
+            DIR.chart = chkChart : DIR.jdTime = chkTime
         End If
         isOpenForm = False
     End Sub

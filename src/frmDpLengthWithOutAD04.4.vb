@@ -321,7 +321,7 @@ NextPage:
                AND jd_time = @jdTime
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
-            DpExecute(mycon, SqlA, New With {.Chart = jdChart, .jdTime = jdTime, .Ymd = Ymd}, "cs2002")
+            DpExecute(mycon, SqlA, New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = Ymd}, "cs2002")
         End If
         '' 입실처리(안과 or oph) 에서 처리 했기 때문에 제외
         ' oph면 ???
@@ -386,6 +386,7 @@ NextPage:
                WHERE jd_chart = @Chart
                AND jd_time = @jdTime "
             DpExecute(mycon, SqlA, New With {.Chart = jdChart, .jdTime = jdTime}, "cs2002")
+            DIR.chart = jdChart : DIR.jdTime = jdTime
         End If
         isOpenForm = False
     End Sub

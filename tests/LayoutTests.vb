@@ -12,7 +12,7 @@ Public Class LayoutTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Db.Exec("DELETE FROM doctor WHERE doctor_code = '03' AND doctor_myung = '소아과'")
-        If modInfo.TableExist(myCon, "", WSREC.DBDir, "dinfoment") Then Db.Exec("DELETE FROM dinfoment WHERE dif_computer = @Machine AND dif_code = 'L7'", New With {Seed.Machine})
+        If modInfo.TableExist(myCon, "", WSREC.DBDir, "dinfoment") Then Db.Exec("DELETE FROM dinfoment WHERE dif_computer = @Machine", New With {Seed.Machine})
         Boards.ClearQueue()
     End Sub
 

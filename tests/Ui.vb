@@ -53,7 +53,7 @@ Public Module Ui
                                   Catch ex As Exception
                                       failure = ex
                                       For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Owner IsNot Nothing OrElse TypeOf x Is cspModels.IConfigurableForm).ToList()
-                                          f.Close()
+                                          If TypeOf f Is cspModels.IConfigurableForm Then CType(f, cspModels.IConfigurableForm).CloseForm() Else f.Close()
                                       Next
                                   End Try
                                   done = True

@@ -308,7 +308,7 @@ Partial Public Class AdDisplayForm
 
             DpExecute(mycon,
                       sqlStr,
-                      New With {.Chart = chart, .jdTime = time,
+                      New With {.Chart = DIR.chart, .jdTime = DIR.jdTime,
                                 .Ymd = nowDate}, "cs2002")
 
         End If
@@ -403,6 +403,7 @@ Partial Public Class AdDisplayForm
             DpExecute(mycon,
                       sqlStr,
                       New With {.Chart = chart, .jdTime = time}, "cs2002")
+            DIR.chart = chart : DIR.jdTime = time
 
         End If
         isOpenForm = False

@@ -321,7 +321,7 @@ jump:
 
             modCommon.DpExecute(mycon,
                                 sql,
-                                New With {.Chart = jdPChart, .jdTime = jdPTime, .Ymd = curYmd},
+                                New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = curYmd},
                                 "cs2002")
         End If
 
@@ -419,6 +419,7 @@ jump:
                       sql,
                       New With {.Chart = jdPChart, .jdTime = jdPTime},
                       "cs2002")
+            DIR.chart = jdPChart : DIR.jdTime = jdPTime
         End If
 
         isOpenForm = False

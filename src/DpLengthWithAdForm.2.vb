@@ -363,7 +363,7 @@ Partial Public Class DpLengthWithAdForm
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
 
-            modCommon.DpExecute(mycon, SQL1, New With {.Chart = pChart, .jdTime = pTime, .Ymd = pYmd}, "cs2002")
+            modCommon.DpExecute(mycon, SQL1, New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = pYmd}, "cs2002")
 
         End If
 
@@ -463,6 +463,7 @@ Partial Public Class DpLengthWithAdForm
                AND jd_time = @jdTime "
 
             modCommon.DpExecute(mycon, SQL1, New With {.Chart = pChart, .jdTime = pTime}, "cs2002")
+            DIR.chart = pChart : DIR.jdTime = pTime
 
         End If
 

@@ -105,8 +105,10 @@ Partial Public Class frmInfoMain
         If TypeOf frm Is frmDpLayout03 Then
             CType(frm, frmDpLayout03).DIR = dir
             CType(frm, frmDpLayout03).mycon = Connection
-            If TypeOf frm Is frmDpLayoutMedia Then grabber = CType(frm, frmDpLayoutMedia).VideoGrabber1
-            If TypeOf frm Is frmDpLayoutMedia Then CType(frm, frmDpLayoutMedia).videoFiles = {dir.videofpath, dir.videofpath2}
+            If TypeOf frm Is frmDpLayoutMedia Then
+                grabber = CType(frm, frmDpLayoutMedia).VideoGrabber1
+                CType(frm, frmDpLayoutMedia).videoFiles = {dir.videofpath, dir.videofpath2}
+            End If
         ElseIf TypeOf frm Is frmDpLayout10 Then
             CType(frm, frmDpLayout10).DIR = dir
             CType(frm, frmDpLayout10).mycon = Connection

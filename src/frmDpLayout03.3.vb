@@ -217,7 +217,7 @@ Partial Public Class frmDpLayout03
                 sSql = sSql & " OR ( doctor_jungji <> '' AND doctor_ymd <= '" & ymd & "' "
                 sSql = sSql & " AND doctor_jungji >= '" & ymd & "' ))"
                 sSql = sSql & " AND doctor_etc3 <> '1' "
-                sSql = sSql & " AND doctor_code = '" & Replace(dT.Rows(0)("jinchal") & "", "'", "''") & "' "
+                sSql = sSql & " AND doctor_code = '" & Replace(dT.Rows(dT.Rows.Count - 1)("jinchal") & "", "'", "''") & "' "
                 sSql = sSql & " ORDER BY doctor_code ASC, doctor_ymd DESC "
                 Dim dt1 As DataTable
                 dt1 = My_SELECT(mycon, sSql, WSREC.DBDir)
@@ -227,12 +227,12 @@ Partial Public Class frmDpLayout03
 
 
                 If DIR.nameprotect = 0 Then
-                    .di.Name = dT.Rows(0)("suname")
-                    .di.realName = dT.Rows(0)("suname")
+                    .di.Name = dT.Rows(dT.Rows.Count - 1)("suname")
+                    .di.realName = dT.Rows(dT.Rows.Count - 1)("suname")
                 ElseIf DIR.nameprotect = 1 Then
-                    .di.realName = dT.Rows(0)("suname")
+                    .di.realName = dT.Rows(dT.Rows.Count - 1)("suname")
                     ' Masks the second character, so "ABCD" becomes "A☆CD" and "AB" becomes "A☆".
-                    .di.Name = Strings.Left(dT.Rows(0)("suName"), 1) & "☆" & Mid(dT.Rows(0)("suName"), 3)
+                    .di.Name = Strings.Left(dT.Rows(dT.Rows.Count - 1)("suName"), 1) & "☆" & Mid(dT.Rows(dT.Rows.Count - 1)("suName"), 3)
                 End If
             End With
 

@@ -828,8 +828,6 @@ Partial Class frmDpLengthWithOutAD04
         Me.pnlPList.ColumnCount = 2
         Me.pnlPList.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.pnlPList.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.pnlPList.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
-        Me.pnlPList.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 25.0!))
         Me.pnlPList.Controls.Add(Me.PanelEx9, 1, 0)
         Me.pnlPList.Controls.Add(Me.PanelEx10, 0, 0)
         Me.pnlPList.Dock = System.Windows.Forms.DockStyle.Fill

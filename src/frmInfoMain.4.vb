@@ -219,6 +219,7 @@ Partial Public Class frmInfoMain
     Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
         ' The display counts as open only while btnOpen is hidden and the config panel is
         ' disabled; otherwise nothing is closed and the application simply exits.
+        exitAfterDisplay = Not btnOpen.Visible
         If btnOpen.Visible = False Then
             If chkdgNum1.Checked = True Then
                 If pnlDPconfig.Enabled = False Then
@@ -279,8 +280,10 @@ Partial Public Class frmInfoMain
             End If
         End If
 
-        ' Runs on every path, so this button always ends the application.
-        Application.Exit()
+        ' Runs on every path, so this button always ends the application. With a display open this
+        ' runs in its notice loop, whose DoEvents takes the quit message under Mono: the display is
+        ' closed and infoStart ends the application once that loop has ended.
+        If exitAfterDisplay Then selectedForm?.CloseForm() Else Application.Exit()
     End Sub
 
     Private Sub chkDpLayout01_CheckedChanged(sender As Object, e As EventArgs) Handles chkDpLayout00.CheckedChanged, chkDpLayout01.CheckedChanged, chkDpLayout02.CheckedChanged, chkDpLayout03.CheckedChanged, chkDpLayout11.CheckedChanged, chkDpLayout12.CheckedChanged

@@ -189,6 +189,7 @@ Partial Public Class frmInfoMain
                 txtDfontCus_G.Text = ""
                 txtDfontCus_H.Text = ""
                 txtDfontCus_I.Text = ""
+                chkdFontBasic.Checked = True
             End If
 
             cmbSkin.Items.Clear()
@@ -475,7 +476,7 @@ Partial Public Class frmInfoMain
         ' Layouts 13 to 24 go through selectedForm. The loop stops at the first checked radio.
         For i = 13 To 24
             If chk(i).Checked Then
-                selectedForm.CloseForm()
+                selectedForm?.CloseForm()
                 Exit For
             End If
         Next

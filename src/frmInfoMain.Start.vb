@@ -3,6 +3,9 @@ Imports pelnodexModCommon.modCommon
 Partial Public Class frmInfoMain
     Inherits DevComponents.DotNetBar.OfficeForm
 
+    ''' <summary>종료 was pressed while a display was open; see btnExit_Click.</summary>
+    Private exitAfterDisplay As Boolean
+
     ''' <summary>
     ''' Opens the saved display of this screen's computer, or with direct of the computer named:
     ''' locks the settings, then shows the layout of ds_dpconfig (21-32 through DpLengthDisPlay,
@@ -10,8 +13,15 @@ Partial Public Class frmInfoMain
     ''' </summary>
     Public Sub infoStart(direct As Boolean, computerName As String)
         If Not direct Then computerName = Computer
-        Dim dT = My_SELECT(Connection, " SELECT * FROM displayset WHERE ds_computer = '" & SqlEscape(computerName) & "' ", WSREC.DBDir)
-        If dT.Rows.Count = 0 Then Exit Sub
+        Dim found = DpQuery(Of Object)(Connection, " SELECT * FROM displayset WHERE ds_computer = @computerName ", New With {computerName}, WSREC.DBDir)
+        If Not found.Any() Then Exit Sub
+        ' The one row as a DataTable, as computerSet takes it.
+        Dim dT As New DataTable
+        Dim values = CType(found.First(), IDictionary(Of String, Object))
+        For Each value In values
+            dT.Columns.Add(value.Key, If(value.Value, "").GetType())
+        Next
+        dT.Rows.Add(values.Values.Select(Function(v) If(v, DBNull.Value)).ToArray())
         If direct Then computerSet(dT)
         Dim row = dT.Rows(0)
         Dim col = Function(name As String) row(name) & ""
@@ -51,6 +61,7 @@ Partial Public Class frmInfoMain
                     .dfontdaegimyung = col("ds_dfontdaegimyung")})
             Catch ex As ObjectDisposedException
             End Try
+            If exitAfterDisplay Then Application.Exit()
             Exit Sub
         End If
 
@@ -124,5 +135,6 @@ Partial Public Class frmInfoMain
             frm.Show(Me)
         Catch ex As ObjectDisposedException
         End Try
+        If exitAfterDisplay Then Application.Exit()
     End Sub
 End Class

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 Imports System.Data.Odbc
 Imports Dapper
 Imports MySql.Data.MySqlClient
@@ -72,20 +73,38 @@ Namespace Global.pelnodexModCommon
             SqlMapper.SetTypeMap(t, New CustomPropertyTypeMap(t, Function(ty, col) ty.GetProperty(col.Substring(col.IndexOf("_"c) + 1), BindingFlags.IgnoreCase Or BindingFlags.Public Or BindingFlags.Instance)))
         End Sub
 
+        ''' <summary>
+        ''' An OdbcConnection binds by position only: each @name becomes Dapper's positional ?pN?,
+        ''' a parameter of its own with that name's value, so a name may stand more than once.
+        ''' </summary>
+        Private Sub ByPosition(con As Object, ByRef sql As String, ByRef param As Object)
+            If Not TypeOf con Is OdbcConnection OrElse param Is Nothing Then Exit Sub
+            Dim values = param, positional As New DynamicParameters()
+            sql = Regex.Replace(sql, "@(\w+)", Function(m)
+                                                    Dim name = "p" & positional.ParameterNames.Count()
+                                                    positional.Add(name, values.GetType().GetProperty(m.Groups(1).Value).GetValue(values))
+                                                    Return "?" & name & "?"
+                                                End Function)
+            param = positional
+        End Sub
+
         Public Function DpQuery(Of T)(con As Object, sql As String, param As Object, db As String) As IEnumerable(Of T)
             UseDatabase(con, db)
             MapColumns(GetType(T))
+            ByPosition(con, sql, param)
             Return SqlMapper.Query(Of T)(CType(con, IDbConnection), sql, param).ToList()
         End Function
 
         Public Function DpQueryFirst(Of T)(con As Object, sql As String, param As Object, db As String) As T
             UseDatabase(con, db)
             MapColumns(GetType(T))
+            ByPosition(con, sql, param)
             Return SqlMapper.QueryFirstOrDefault(Of T)(CType(con, IDbConnection), sql, param)
         End Function
 
         Public Function DpExecute(con As Object, sql As String, param As Object, db As String) As Integer
             UseDatabase(con, db)
+            ByPosition(con, sql, param)
             Return SqlMapper.Execute(CType(con, IDbConnection), sql, param)
         End Function
 

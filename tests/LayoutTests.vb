@@ -17,9 +17,9 @@ Public Class LayoutTests
     End Sub
 
     ''' <summary>
-    ''' Three rooms: rooms 01 and 02 side by side, room 01's names 6-7 on its second turn, then room 03
-    ''' alone; clock and notice line (with this computer's notice) run, a called patient pops up, and
-    ''' Esc gives the settings back. Layout 04 (03 with a media side) plays the first picked video.
+    ''' Three rooms: rooms 01 and 02 side by side (split evenly), room 01's names 6-7 on its second turn,
+    ''' then room 03 alone; clock and notice line (with this computer's notice) run, two patients called
+    ''' at once pop up one after the other (the later first), and Esc gives the settings back. Layout 04 (03 with a media side) plays the first picked video.
     ''' </summary>
     <Theory>
     <InlineData(3, GetType(frmDpLayout03), 1)>
@@ -42,7 +42,11 @@ Public Class LayoutTests
                 Assert.True(Ui.PumpUntil(Function() d.lblJinTitle1.Text = "소아과", 3000), "next page: " & d.lblJinTitle1.Text)
                 Assert.Equal({"박☆1", "", ""}, {d.lblDnameA01.Text, d.lblJinTitle2.Text, d.lblDnameB01.Text})
 
-                Assert.Equal({"이☆2/외과"}, CallPatient("이나2"))
+                Dim widths = d.TableLayoutPanel2.GetColumnWidths()
+                Assert.InRange(widths(0) - widths(1), -1, 1)
+
+                Db.Exec("UPDATE jd SET jd_check = '3' WHERE jd_ymd = @Today AND jd_chart = '박다1'", New With {Boards.Today})
+                Assert.Equal({"이☆2/외과", "박☆1/소아과"}, CallPatient("이나2"))
 
                 Ui.Press(d, Keys.Escape)
                 Ui.Pump(200)
@@ -115,11 +119,11 @@ Public Class LayoutTests
         Assert.Equal({"홍☆1/내과/centred"}, popups)
     End Sub
 
-    ''' <summary>Calls the waiting patient of chart (jd_check 3) and returns the popups seen (name/room, then more) until the display has marked the call.</summary>
+    ''' <summary>Calls the waiting patient of chart (jd_check 3) and returns the popups seen (name/room, then more) until the display has marked every call.</summary>
     Private Function CallPatient(chart As String, Optional more As Func(Of PopupJinryo, String) = Nothing) As List(Of String)
         Db.Exec("UPDATE jd SET jd_check = '3' WHERE jd_ymd = @Today AND jd_chart = @chart", New With {Boards.Today, chart})
         Return Ui.Seen(Of PopupJinryo)(Function(p) p.lbl_popName.Text & "/" & p.lbl_popJinryo.Text & If(more Is Nothing, "", "/" & more(p)),
-                                       Sub() Ui.PumpUntil(Function() DpQueryFirst(Of String)(myCon, "SELECT jd_etc5 FROM jd WHERE jd_chart = @chart", New With {chart}, WSREC.DBDir) = "1", 8000))
+                                       Sub() Ui.PumpUntil(Function() Not DpQueryFirst(Of Boolean)(myCon, "SELECT 1 FROM jd WHERE jd_ymd = @Today AND jd_check = '3' AND IFNULL(jd_etc5, '') <> '1'", New With {Boards.Today}, WSREC.DBDir), 8000))
     End Function
 
     ''' <summary>

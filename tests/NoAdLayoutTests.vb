@@ -68,7 +68,7 @@ Public Class NoAdLayoutTests
     End Sub
 
     ''' <summary>
-    ''' Layout 32 shows two rooms side by side and turns the page only when both columns have shown
+    ''' Layout 32 shows two rooms side by side (split evenly) and turns the page only when both columns have shown
     ''' all their names (badges on the second turn too); an odd last room leaves the right side empty.
     ''' </summary>
     <Fact>
@@ -79,13 +79,18 @@ Public Class NoAdLayoutTests
         Db.Exec("UPDATE jd SET jd_etc7 = '1', jd_xray = '1' WHERE jd_chart = '김가22'")
         Dim first = String.Join(" ", Enumerable.Range(1, 20).Select(Function(i) "김☆" & i))
         Cycles(32, 3, Function(d) Column(d, "A", "lblJinTitleNum1", "DaegiLabel") & " | " & Column(d, "B", "lblJinTitleNum2", "DetailLabel2"),
-               {$"01 23: {first} | 02 1: 이☆1", "01 23: 김☆21 김☆22[촬영완료] 김☆23 | 02 1: 이☆1", "03 1: 박☆1 |  0: "})
+               {$"01 23: {first} | 02 1: 이☆1", "01 23: 김☆21 김☆22[촬영완료] 김☆23 | 02 1: 이☆1", "03 1: 박☆1 |  0: "},
+               Sub(d)
+                   Dim widths = CType(Ctl(d, "pnlPList"), TableLayoutPanel).GetColumnWidths()
+                   Assert.InRange(widths(0) - widths(1), -1, 1)
+               End Sub)
     End Sub
 
-    ''' <summary>Opens layout, records each page the room change draws and checks they come round as expected.</summary>
-    Private Sub Cycles(layout As Integer, rooms As Integer, page As Func(Of Form, String), expected As String())
+    ''' <summary>Opens layout, runs shown on it, records each page the room change draws and checks they come round as expected.</summary>
+    Private Sub Cycles(layout As Integer, rooms As Integer, page As Func(Of Form, String), expected As String(), Optional shown As Action(Of Form) = Nothing)
         Open(layout, rooms,
              Sub(f, d)
+                 shown?.Invoke(d)
                  Dim pages As New List(Of String)
                  AddHandler CType(Ctl(d, "Timer2"), Timer).Tick, Sub() pages.Add(page(d))
                  Assert.True(Ui.PumpUntil(Function() pages.Count > expected.Length, 5000), String.Join(" / ", pages))

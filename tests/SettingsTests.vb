@@ -154,8 +154,9 @@ Public Class SettingsTests
     End Sub
 
     ''' <summary>
-    ''' Picking another computer (saved with a TV device this machine lacks): Yes loads all its settings,
-    ''' No keeps the screen and takes only its video and adverts.
+    ''' Picking another computer (saved with a TV device this machine lacks and the basic sizes) while
+    ''' custom sizes are chosen: Yes loads all its settings, No keeps the screen and takes only its
+    ''' video and adverts.
     ''' </summary>
     <Theory, InlineData(True), InlineData(False)>
     Public Sub PickingAnotherComputerAsksWhetherToLoadItsSettings(yes As Boolean)
@@ -172,6 +173,7 @@ Public Class SettingsTests
         Db.Exec("UPDATE displayset SET ds_computer = 'PC-OTHER', ds_tvDevice = '99' WHERE ds_computer = @Machine", New With {Seed.Machine})
         f = Ui.Settings()
         Try
+            f.chkdFontCustom.Checked = True
             Ui.Reply("컴퓨터 설정으로 변경하시겠습니까", If(yes, DialogResult.Yes, DialogResult.No))
             f.cmbComputer.SelectedItem = "PC-OTHER"
             Ui.Pump(200)
@@ -182,6 +184,7 @@ Public Class SettingsTests
             Assert.True(f.btnOpen.Enabled)
             Assert.Equal(yes, f.chkDpLayout07.Checked)
             Assert.Equal(Not yes, f.chkDpLayout01.Checked)
+            Assert.Equal(yes, f.chkdFontBasic.Checked)
             Assert.Equal(yes, CBool(f.sprJinRyoList.Sheets(0).Cells(0, 0).Value))
         Finally
             f.Close()

@@ -60,6 +60,56 @@ Public Class StartTests
         End Try
     End Sub
 
+    ''' <summary>화면 띄움 of a board (21-32) on 기타 영상 with no saved video is refused and goes back to editing.</summary>
+    <Fact>
+    Public Sub OpenWithoutAVideoIsRefusedAndGoesBackToEditing()
+        Dim f = Ui.Settings("저장하시겠습니까")
+        Try
+            Save(f, 29, f.chkUseGita)
+            f.btnOpen.PerformClick()
+            Assert.Contains(Ui.Messages, Function(m) m.StartsWith("저장된 영상경로가 존재하지 않습니다"))
+            Assert.Equal({True, True, True, 3}, {f.btnOpen.Visible, f.pnlDPconfig.Enabled, f.btnSave.Enabled, f.TabSet.SelectedTabIndex})
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 종료 pressed while a display (03, 32) runs its notice loop ends the settings screen shown as
+    ''' Sub Main shows it (ShowDialog), so the program ends.
+    ''' </summary>
+    <Theory>
+    <InlineData(3)>
+    <InlineData(32)>
+    Public Sub ExitWithADisplayOpenEndsTheProgram(layout As Integer)
+        Dim f = Ui.Settings("저장하시겠습니까")
+        Try
+            Save(f, layout, f.chkUseTV)
+        Finally
+            f.Close()
+        End Try
+        Dim main As New frmInfoMain With {.CurrentUser = f.CurrentUser, .Connection = myCon}
+        Dim opening As New Timer With {.Interval = 500}, ending As New Timer With {.Interval = 1500}
+        AddHandler opening.Tick, Sub()
+                                     opening.Stop()
+                                     ending.Start()
+                                     main.btnOpen.PerformClick()
+                                 End Sub
+        AddHandler ending.Tick, Sub()
+                                    ending.Stop()
+                                    main.btnExit.PerformClick()
+                                End Sub
+        ' Without an end the dialog would wait for ever: the run stops and says so.
+        Using watchdog As New Threading.Timer(Sub()
+                                                  Console.WriteLine("종료 with a display open did not end the settings screen")
+                                                  Environment.Exit(1)
+                                              End Sub, Nothing, 30000, Threading.Timeout.Infinite)
+            opening.Start()
+            main.ShowDialog()
+        End Using
+        Assert.True(main.IsDisposed)
+    End Sub
+
     <Fact>
     Public Sub TvVolumeGoesToTheOpenLayout()
         Dim f = Ui.Settings("저장하시겠습니까")
@@ -80,6 +130,16 @@ Public Class StartTests
         Finally
             f.Close()
         End Try
+    End Sub
+
+    ''' <summary>Saves layout (up to ten names), the display use and the first room ticked (진료중).</summary>
+    Private Sub Save(f As frmInfoMain, layout As Integer, use As DevComponents.DotNetBar.Controls.CheckBoxX)
+        f.chkdgNum1.Checked = True
+        use.Checked = True
+        LayoutBox(f, layout).Checked = True
+        f.sprJinRyoList.Sheets(0).Cells(0, 0).Value = True
+        f.sprJinRyoList.Sheets(0).Cells(0, f.sprJinRyoList.Sheets(0).Columns("상태").Index).Value = "진료중"
+        f.btnSave.PerformClick()
     End Sub
 
     Private Function LayoutBox(f As frmInfoMain, layout As Integer) As DevComponents.DotNetBar.Controls.CheckBoxX

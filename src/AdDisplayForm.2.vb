@@ -56,11 +56,9 @@ Partial Public Class AdDisplayForm
                 pnl_video1.Visible = True
                 pnl_video1.Dock = DockStyle.Fill
 
-                If pnl_video1.Visible Then
-                    ' With uiMode "none" the player shows only the video area, with no transport
-                    ' controls for viewers to click.
-                    AxWindowsMediaPlayer1.uiMode = "none"
-                End If
+                ' With uiMode "none" the player shows only the video area, with no transport
+                ' controls for viewers to click.
+                AxWindowsMediaPlayer1.uiMode = "none"
 
             Case "3" ''정보
 

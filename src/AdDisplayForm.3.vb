@@ -301,15 +301,13 @@ Partial Public Class AdDisplayForm
 
         If popupChk Then
             sqlStr = " UPDATE jd SET jd_etc5 = NULL" &
-                     "               WHERE jd_chart = @Chart " &
-                     "               AND jd_time = @jdTime" &
+                     "               WHERE jd_etc5 = '1' " &
                      "               AND (jd_check = '2' or jd_check = '0') " &
                      "               AND jd_ymd = @Ymd "
 
             DpExecute(mycon,
                       sqlStr,
-                      New With {.Chart = DIR.chart, .jdTime = DIR.jdTime,
-                                .Ymd = nowDate}, "cs2002")
+                      New With {.Ymd = nowDate}, "cs2002")
 
         End If
 
@@ -403,7 +401,6 @@ Partial Public Class AdDisplayForm
             DpExecute(mycon,
                       sqlStr,
                       New With {.Chart = chart, .jdTime = time}, "cs2002")
-            DIR.chart = chart : DIR.jdTime = time
 
         End If
         isOpenForm = False

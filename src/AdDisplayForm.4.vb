@@ -79,6 +79,8 @@ Partial Public Class AdDisplayForm
                             lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
                             lbljinIng(alpha)(pNum).Text = "검사완료"
+                        Else
+                            lbljinIng(alpha)(pNum).Text = ""
                         End If
 
 
@@ -125,6 +127,8 @@ Partial Public Class AdDisplayForm
                             lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
                             lbljinIng(alpha)(pNum).Text = "검사완료"
+                        Else
+                            lbljinIng(alpha)(pNum).Text = ""
                         End If
 
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
@@ -158,17 +162,16 @@ Partial Public Class AdDisplayForm
         ' The chart value is escaped before it is placed inside the quoted literal.
         Sql = $" SELECT ee_chk, ee_state FROM eyeexam WHERE ee_chart = '{MySqlHelper.EscapeString(Chart)}' AND ee_ymd = '{Ymd}' AND ee_dc <> '1' "
         Using di As MySqlDataReader = MyReader(mycon, Sql, WSREC.DBDir)
-            ' Only the first row returned is looked at, and either branch returns. With several
-            ' rows for the day, the result depends on which row the database sends first.
+            ' Each row for the day is looked at until one is an active exam.
             Do While di.Read
                 If di.Item("ee_chk") <> "1" And di.Item("ee_state") <> "" Then
                     Return True
                 Else
-                    Return False
+                    Continue Do
                 End If
             Loop
         End Using
-        ' Reached only when no row matches, giving False.
+        ' Reached when no row is an active exam, giving False.
         Return False
     End Function
 

@@ -91,12 +91,9 @@ Partial Public Class AdDisplayForm
                     Me.Location = New Point(Convert.ToInt32(screens(1).Bounds.X))
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
-                ' Declining leaves the whole method. Media playback and skin colours are then
-                ' never applied. Declining the similar prompt for monitor 2 only skips the move.
+                ' Declining only skips the move, as with the similar prompt for monitor 2.
                 If Msg("저장된 화면표시 모니터와 다릅니다. 체크한 모니터로 화면을 띄우겠습니까?",
-                        MessageBoxButtons.YesNo, 1, "") <> Windows.Forms.DialogResult.Yes Then
-                    Exit Sub
-                Else
+                        MessageBoxButtons.YesNo, 1, "") = Windows.Forms.DialogResult.Yes Then
                     DIR.dpway = "0"
                     DIR.popLocation = False
                     If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
@@ -128,9 +125,9 @@ Partial Public Class AdDisplayForm
                 End If
             End If
 
-            ' Both branches use screens(2), so this path needs a third screen attached. The outer
-            ' check only guarantees two.
-            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" Then
+            ' Both branches use screens(2), so this path needs a third screen attached. It is
+            ' skipped when fewer than three are attached.
+            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" AndAlso screens.Length >= 3 Then
                 DIR.dpway = "2"
                 DIR.popLocation = True '카운트다운이후 전체화면으로 전환 
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then

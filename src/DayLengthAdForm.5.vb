@@ -137,7 +137,7 @@ Partial Public Class DayLengthAdForm
 
             ' Indexes screens(2), so three monitors must be connected for this choice. No prompt
             ' is shown when the saved choice differs.
-            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" Then
+            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" And screens.Length >= 3 Then
                 DIR.dpway = "2"
                 DIR.popLocation = True
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
@@ -154,10 +154,9 @@ Partial Public Class DayLengthAdForm
         ' A value of 1 shows neither video nor images.
         Select Case dpModel.dpuse
             Case 2
-                ' Scales the stored volume by 0.02 with Math.Round's round-half-to-even: 50 gives
-                ' 1, 75 gives 2 (1.5 rounds to even), 25 gives 0 (0.5 rounds to even). CDbl throws
-                ' on text that is not numeric.
-                Dim tempVolumn As Integer = Math.Round(CDbl(DIR.videovolume) * 0.02)
+                ' Scales the stored volume by 0.02 and keeps the fraction: 25 gives 0.5, 50 gives
+                ' 1. CDbl throws on text that is not numeric.
+                Dim tempVolumn As Double = CDbl(DIR.videovolume) * 0.02
                 Play({DIR.videofpath, DIR.videofpath2}, tempVolumn)
 
             Case 3  '이미지

@@ -122,7 +122,7 @@ Partial Public Class DpLengthForm
 		Dim today As String
 		Dim result As DataTable
 		today = Format(Date.Now, "yyyyMMdd")
-           If Not Strings.Right(jjs(_rotationCycle * 1 + countNum), 1) Is Nothing Then
+           If Strings.Right(jjs(_rotationCycle * 1 + countNum), 1) <> "" Then
                Select Case Strings.Right(jjs(_rotationCycle * 1 + countNum), 1)
                    Case "A"
                        GetJinLabels("TN")(countNum).Text = cCount(_rotationCycle * 1 + countNum)
@@ -199,17 +199,17 @@ Partial Public Class DpLengthForm
 
 					' Order sets precedence: in treatment, then hold/testing, then done
 					' (jd_etc7), then booked (jd_etc8). The first match wins.
-					If dt1.Rows(num - 1)("jdcheck") = 3 And Trim(dt1.Rows(num - 1)("jd_etc5") & "") = "1" Then
+					If Val(dt1.Rows(num - 1)("jdcheck") & "") = 3 And Trim(dt1.Rows(num - 1)("jd_etc5") & "") = "1" Then
                            pnljiningback(alpha)(pNum).Visible = True
                            pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromKnownColor(KnownColor.Highlight)
                            pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromKnownColor(KnownColor.Highlight)
                            lbljinIng(alpha)(pNum).Text = "진료중"
-                       ElseIf dt1.Rows(num - 1)("jd_boryu") = "1" Then
+                       ElseIf Trim(dt1.Rows(num - 1)("jd_boryu") & "") = "1" Then
                            ' A held patient with any x-ray, lab or pt flag counts as testing.
                            ' Otherwise the patient shows as on hold.
-                           If dt1.Rows(num - 1)("jd_xray") = "1" Or
-                               dt1.Rows(num - 1)("jd_lab") = "1" Or
-                               dt1.Rows(num - 1)("jd_pt") = "1" Then
+                           If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" Or
+                               Trim(dt1.Rows(num - 1)("jd_lab") & "") = "1" Or
+                               Trim(dt1.Rows(num - 1)("jd_pt") & "") = "1" Then
                                pnljiningback(alpha)(pNum).Visible = True
                                pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromArgb(25, 99, 106)
                                pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(25, 99, 106)
@@ -229,13 +229,13 @@ Partial Public Class DpLengthForm
 
                            ' If no xray/lab pair below matches, the panel turns green but keeps
                            ' its earlier text.
-                           If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then
+                           If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") & "") = "0" Then
 
                                lbljinIng(alpha)(pNum).Text = "촬영완료"
-                           ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
+                           ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") & "") = "1" Then
 
                                lbljinIng(alpha)(pNum).Text = "검사완료"
-                           ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
+                           ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") & "") = "1" Then
                                lbljinIng(alpha)(pNum).Text = "검사완료"
                            End If
                        ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
@@ -249,15 +249,15 @@ Partial Public Class DpLengthForm
                        End If
                    Else
                        ' Same precedence as the ophthalmology branch, without the eye-exam check.
-                       If dt1.Rows(num - 1)("jdcheck") = 3 And Trim(dt1.Rows(num - 1)("jd_etc5") & "") = "1" Then
+                       If Val(dt1.Rows(num - 1)("jdcheck") & "") = 3 And Trim(dt1.Rows(num - 1)("jd_etc5") & "") = "1" Then
                            pnljiningback(alpha)(pNum).Visible = True
                            pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromKnownColor(KnownColor.Highlight)
                            pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromKnownColor(KnownColor.Highlight)
                            lbljinIng(alpha)(pNum).Text = "진료중"
-                       ElseIf dt1.Rows(num - 1)("jd_boryu") = "1" Then
-                           If dt1.Rows(num - 1)("jd_xray") = "1" Or
-                               dt1.Rows(num - 1)("jd_lab") = "1" Or
-                               dt1.Rows(num - 1)("jd_pt") = "1" Then
+                       ElseIf Trim(dt1.Rows(num - 1)("jd_boryu") & "") = "1" Then
+                           If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" Or
+                               Trim(dt1.Rows(num - 1)("jd_lab") & "") = "1" Or
+                               Trim(dt1.Rows(num - 1)("jd_pt") & "") = "1" Then
                                pnljiningback(alpha)(pNum).Visible = True
                                pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromArgb(25, 99, 106)
                                pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(25, 99, 106)
@@ -272,13 +272,13 @@ Partial Public Class DpLengthForm
                            pnljiningback(alpha)(pNum).Visible = True
                            pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromArgb(96, 106, 25)
                            pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
-                           If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then
+                           If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") & "") = "0" Then
 
                                lbljinIng(alpha)(pNum).Text = "촬영완료"
-                           ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
+                           ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") & "") = "1" Then
 
                                lbljinIng(alpha)(pNum).Text = "검사완료"
-                           ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
+                           ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") & "") = "1" Then
                                lbljinIng(alpha)(pNum).Text = "검사완료"
                            End If
                        ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then

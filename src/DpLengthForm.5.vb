@@ -96,7 +96,7 @@ Partial Public Class DpLengthForm
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
                 '화면표시모니터와 다를 때
-                If Msg("저장된 화면표시 모니터와 다릅니다. 체크한 모니터로 화면을 띄우겠습니까?", MessageBoxButtons.YesNo, 1, "") <> Windows.Forms.DialogResult.Yes Then Exit Sub
+                If Msg("저장된 화면표시 모니터와 다릅니다. 체크한 모니터로 화면을 띄우겠습니까?", MessageBoxButtons.YesNo, 1, "") = Windows.Forms.DialogResult.Yes Then
 
                 Me.DIR.dpway = "0"
                 Me.DIR.popLocation = False
@@ -105,6 +105,7 @@ Partial Public Class DpLengthForm
                     Me.Location = New Point(allScreens(0).Bounds.X)
                 Else
                     Me.Location = New Point(allScreens(1).Bounds.X)
+                End If
                 End If
             End If
 
@@ -135,7 +136,7 @@ Partial Public Class DpLengthForm
             End If
 
             '3개 모니터인 경우
-            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" Then
+            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" And allScreens.Length >= 3 Then
                 Me.DIR.dpway = "2"
                 Me.DIR.popLocation = True
 
@@ -151,10 +152,9 @@ Partial Public Class DpLengthForm
         Select Case dpModel.dpuse
             Case 1 : '정지화면
             Case 2 : '동영상
-                ' Example: a videovolume of 50 gives 50 * 0.02 = 1.0, so 1. A value of 75 gives
-                ' 1.5, which CInt rounds to even, so 2. A value of 25 gives 0.5, which rounds to
-                ' 0. Only whole values reach Play.
-                Dim n3 As Integer = CInt(DIR.videovolume * 0.02)
+                ' Example: a videovolume of 50 gives 50 * 0.02 = 1.0, and a value of 25 gives
+                ' 0.5. The fractional value reaches Play unrounded.
+                Dim n3 As Double = DIR.videovolume * 0.02
                 Play(New String() {DIR.videofpath, DIR.videofpath2}, n3)
             Case 3 : '이미지
                 '이미지경로 보낸거 

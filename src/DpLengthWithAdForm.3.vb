@@ -115,10 +115,10 @@ Partial Public Class DpLengthWithAdForm
       Dim DT1 As DataTable
 
       ''예약구분
-      If Strings.Right(jjs(_displayPassCount * 1 + countNum), 1) IsNot Nothing Then
+      If Strings.Right(jjs(_displayPassCount * 1 + countNum), 1) Like "[ABC]" Then
          ' The last character of the entry picks the title: A shows the count, B shows the doctor
-         ' as off and C shows the doctor in surgery. Any other character leaves the label
-         ' unchanged.
+         ' as off and C shows the doctor in surgery. Any other character, or none, shows the
+         ' count.
          Select Case Strings.Right(jjs(_displayPassCount * 1 + countNum), 1)
             Case "A"
                lblJinT("TN")(countNum).Text = cCount(_displayPassCount * 1 + countNum)

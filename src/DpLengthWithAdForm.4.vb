@@ -138,7 +138,7 @@ Partial Public Class DpLengthWithAdForm
             End If
 
             ' Both branches use the third entry of AllScreens, whichever screen sits at X 0.
-            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" Then
+            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" And allDisplay.Length() >= 3 Then
                 DIR.dpway = "2"
                 DIR.popLocation = True
                 If Convert.ToInt32(allDisplay(0).Bounds.X) = 0 Then
@@ -152,9 +152,9 @@ Partial Public Class DpLengthWithAdForm
         ' 2 loops the two advert videos, 3 rotates the advert images, and 1 starts neither.
         Select Case dpModel.dpuse
             Case Is = 2
-                ' Assigning to Integer rounds the product to a whole number, so a videovolume of
-                ' 50 gives 1 and 100 gives 2.
-                Dim newvol As Integer = (DIR.videovolume * 0.02)
+                ' The product keeps its fraction, so a videovolume of 50 gives 1 and 100 gives
+                ' 2.
+                Dim newvol As Double = (DIR.videovolume * 0.02)
                 Play(New String() {DIR.videofpath, DIR.videofpath2}, newvol) '호출단
             Case Is = 3
                 ' This is set before pb_adimgtime because that call starts the timer. The Windows

@@ -273,10 +273,9 @@ Module modInfo
             Sql = " SELECT 1 FROM INFORMATION_SCHEMA.tables "
             Sql = Sql & " WHERE table_schema = '" & Replace(SqlStrMore(DBName), "'", "''") & "' "
             Sql = Sql & " AND table_name = '" & Replace(SqlStrMore(TbName), "'", "''") & "' "
-            ' This leaves the connection on the mysql database. Later calls switch back because
-            ' they compare the current database first. DBName is used as given here; an empty name
+            ' This runs on the application database. DBName is used as given here; an empty name
             ' is not replaced in this branch.
-            dTable = My_SELECT(tCon, Sql, "mysql")
+            dTable = My_SELECT(tCon, Sql, WSREC.DBDir)
             If dTable.Rows.Count = 0 Then
                 TableExist = False
             Else
@@ -390,7 +389,7 @@ Public Class JdQuery
                 ' Both halves take today's rows for this room and leave out jd_check 2, 4 and 5.
                 ' The first half has rows with a non-empty jd_gubun and the second the rest, each
                 ' ordered by jd_time.
-                sSql = $" (SELECT jd_jinchal AS jinchal, jd_chart AS chart, jd_suname AS suname,  
+                sSql = $" SELECT * FROM ((SELECT jd_jinchal AS jinchal, jd_chart AS chart, jd_suname AS suname,  
              jd_time AS jdtime, jd_check AS jdcheck, jd_gubun, jd_boryu, jd_xray, jd_lab, jd_pt, jd_sayu, jd_etc5, jd_etc7, jd_etc8 
              FROM jd 
              WHERE 1 = 1 
@@ -410,7 +409,7 @@ Public Class JdQuery
                 ' This filter is repeated so that both halves of the UNION use the same boryu
                 ' rule.
                 If boryu = "0" Then sSql = sSql & " AND jd_boryu = '0' "
-                sSql = sSql & " AND jd_check NOT IN ('2', '4', '5') AND jd_gubun = '' ORDER BY jdtime) "
+                sSql = sSql & " AND jd_check NOT IN ('2', '4', '5') AND jd_gubun = '' ORDER BY jdtime)) u ORDER BY (jd_gubun = ''), jdtime "
 
                 '--------------------------------------------------------------------------------------
                 '   일반

@@ -326,7 +326,7 @@ Partial Public Class frmDpLayout03
 
         Dim jDate As String = Format(Date.Now, "yyyyMMdd")
         Dim jdNDIs As DataTable
-        If Strings.Right(jjs((_pageTick * 2) + countNum), 1) IsNot Nothing Then
+        If Strings.Right(jjs((_pageTick * 2) + countNum), 1) <> "" Then
             ' "A" shows the doctor's cCount value normally. "B" jumps to the off-duty display, and
             ' "C" jumps to the in-surgery display. Any other character leaves the number label
             ' unchanged.

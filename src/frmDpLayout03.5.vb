@@ -68,8 +68,9 @@ Partial Public Class frmDpLayout03
             pnljiningback(alpha)(pNum).Visible = True
             pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromArgb(96, 106, 25)
             pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
-            ' If none of these flag patterns match, the panel takes this colour but the label
-            ' keeps its previous text.
+            ' If none of these flag patterns match, the panel takes this colour and the label
+            ' is left empty.
+            lbljinIng(alpha)(pNum).Text = ""
             If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then
               lbljinIng(alpha)(num - 1).Text = "촬영완료"
             ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
@@ -113,6 +114,7 @@ Partial Public Class frmDpLayout03
             pnljiningback(alpha)(pNum).Visible = True
             pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromArgb(96, 106, 25)
             pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
+            lbljinIng(alpha)(pNum).Text = ""
             If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "0") Then
               lbljinIng(alpha)(num - 1).Text = "촬영완료"
             ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then

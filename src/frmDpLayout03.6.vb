@@ -100,7 +100,7 @@ Partial Public Class frmDpLayout03
 
 #Region "timer Event Methods"
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        lblTime.Text = Format(DateTime.Now, FormatDateTime(DateTime.Now, DateFormat.LongTime))
+        lblTime.Text = FormatDateTime(DateTime.Now, DateFormat.LongTime)
         ' Gives a date such as 2024-03-05, with zero-padded month and day.
         lblDate.Text = Format(DateTime.Now, "yyyy-MM-dd")
     End Sub

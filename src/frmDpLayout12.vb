@@ -269,11 +269,12 @@ Public Class frmDpLayout12
 
             dt1 = My_SELECT(mycon, sqlStr, WSREC.DBDir)
             ' Rows come ordered by jdtime, so after the loop DIR.chart, DIR.jdTime and tmpStr hold
-            ' the latest called patient.
+            ' the earliest called patient, the same row shown below.
             For Each dr As DataRow In dt1.Rows         '--환자를 찾으면.
                 DIR.chart = dr("chart")             '--chart번호
                 DIR.jdTime = dr("jdtime")              '--접수시간
                 tmpStr = Trim(dr!jd_etc5 & "")
+                Exit For
             Next
 
             '--팝업창 띄우는 조건
@@ -312,8 +313,10 @@ Public Class frmDpLayout12
 
                     dt = My_SELECT(mycon, retStr, WSREC.DBDir)
 
-                    ' Rows(0) requires at least one matching doctor row for the room.
-                    .di.Jinryo = dt.Rows(0)("doctor_myung")
+                    ' The room name is set only when a matching doctor row exists.
+                    If dt.Rows.Count <> 0 Then
+                        .di.Jinryo = dt.Rows(0)("doctor_myung")
+                    End If
 
                     '-- 이름보호설정
                     If DIR.nameprotect = 0 Then      '-- 이름 그대로
@@ -401,7 +404,7 @@ Public Class frmDpLayout12
 
     '--시계 Timer
     Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
-        lblTime.Text = Format(DateTime.Now, FormatDateTime(DateTime.Now, DateFormat.LongTime))
+        lblTime.Text = FormatDateTime(DateTime.Now, DateFormat.LongTime)
         lblDate.Text = Format(DateTime.Now, "yyyy-MM-dd")
     End Sub
 
@@ -509,7 +512,7 @@ Public Class frmDpLayout12
                     pb_adimg5.Image = DIR.vimg5
                     Timer_img1.Start()
                 Else
-                    imgTimechk = 4
+                    imgTimechk = -1
                     Timer_img1.Start()
                 End If
             Else
@@ -533,9 +536,9 @@ Public Class frmDpLayout12
                 Call pb_adimgtime()
             End If
         Else
-            ' Any value past 4 resets to 0 without changing the pictures; the next tick of the
-            ' running timer then adds one.
-            imgTimechk = 0
+            ' Any value past 4 resets to -1 without changing the pictures; the next tick of the
+            ' running timer then adds one and shows slot 0.
+            imgTimechk = -1
         End If
     End Sub
 

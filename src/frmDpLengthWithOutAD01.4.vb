@@ -66,13 +66,12 @@ Partial Public Class frmDpLengthWithOutAD01
             If dpModel.dpWayMonitor = "1" And dpModel.dpway = "0" Then
                 DIR.dpway = "0"
                 DIR.popLocation = False
-                ' Mode "1" targets whichever of the first two screens starts at X 0. The
-                ' one-integer Point constructor packs X into the low 16 bits and Y into the high
-                ' 16 bits, so 1920 gives (1920, 0).
+                ' Mode "1" targets whichever of the first two screens starts at X 0. The window
+                ' takes that screen's top-left corner, both X and Y.
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(screens(0).Bounds.X))
+                    Me.Location = screens(0).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(screens(1).Bounds.X))
+                    Me.Location = screens(1).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
                 ' This prompt appears when the saved monitor is the other one. Answering No
@@ -81,9 +80,9 @@ Partial Public Class frmDpLengthWithOutAD01
                     DIR.dpway = "0"
                     DIR.popLocation = False
                     If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                        Me.Location = New Point(Convert.ToInt32(screens(0).Bounds.X))
+                        Me.Location = screens(0).Bounds.Location
                     Else
-                        Me.Location = New Point(Convert.ToInt32(screens(1).Bounds.X))
+                        Me.Location = screens(1).Bounds.Location
                     End If
                 Else
                     Exit Sub
@@ -96,9 +95,9 @@ Partial Public Class frmDpLengthWithOutAD01
                 DIR.dpway = "1"
                 DIR.popLocation = True
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(screens(1).Bounds.X))
+                    Me.Location = screens(1).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(screens(0).Bounds.X))
+                    Me.Location = screens(0).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "2" And dpModel.dpway = "0" Then
                 ' Answering No here does not return. The window keeps its current location and the
@@ -107,16 +106,16 @@ Partial Public Class frmDpLengthWithOutAD01
                     DIR.dpway = "1"
                     DIR.popLocation = True
                     If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                        Me.Location = New Point(Convert.ToInt32(screens(1).Bounds.X))
+                        Me.Location = screens(1).Bounds.Location
                     Else
-                        Me.Location = New Point(Convert.ToInt32(screens(0).Bounds.X))
+                        Me.Location = screens(0).Bounds.Location
                     End If
                 End If
             End If
 
             ' Mode "3" with dpway "2" uses screens(2) on both branches, so it relies on at least
             ' three attached screens.
-            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" Then
+            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" And screens.Length >= 3 Then
                 DIR.dpway = "2"
                 DIR.popLocation = True
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
@@ -233,7 +232,7 @@ Partial Public Class frmDpLengthWithOutAD01
         If Len(lblJinTitle1.Text) > 7 And Len(lblJinTitle1.Text) < 9 Then
 
             lblJinTitle1.Font = New Font(DIR.dfont, 30 + CInt(DIR.dfontSize), FontStyle.Bold)
-        ElseIf Len(lblJinTitle1.Text) > 9 And Len(lblJinTitle1.Text) Then
+        ElseIf Len(lblJinTitle1.Text) > 8 Then
             lblJinTitle1.Font = New Font(DIR.dfont, 28 + CInt(DIR.dfontSize), FontStyle.Bold)
         Else
             lblJinTitle1.Font = New Font(DIR.dfont, 35 + CInt(DIR.dfontSize), FontStyle.Bold)

@@ -74,6 +74,8 @@ Partial Public Class frmDpLengthWithOutAD02
                             lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
                             lbljinIng(alpha)(pNum).Text = "검사완료"
+                        Else
+                            lbljinIng(alpha)(pNum).Text = ""
                         End If
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
                         pnljiningback(alpha)(pNum).Visible = True
@@ -112,6 +114,8 @@ Partial Public Class frmDpLengthWithOutAD02
                             lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
                             lbljinIng(alpha)(pNum).Text = "검사완료"
+                        Else
+                            lbljinIng(alpha)(pNum).Text = ""
                         End If
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
                         pnljiningback(alpha)(pNum).Visible = True
@@ -140,12 +144,12 @@ Partial Public Class frmDpLengthWithOutAD02
                                           MySqlHelper.EscapeString(Chart & ""), sBDate)
         Using reader As MySqlDataReader = MyReader(mycon, sql, WSREC.DBDir)
             While reader.Read
-                ' Only the first row read decides the result. The query has no ORDER BY, so with
-                ' several exams today that row is whichever the server returns first.
+                ' Every row read is checked until one open exam is found, so the order the
+                ' server returns the rows in does not matter.
                 If reader("ee_chk") <> "1" And reader("ee_state") <> "" Then
                     Return True
                 Else
-                    Return False
+                    Continue While
                 End If
             End While
         End Using

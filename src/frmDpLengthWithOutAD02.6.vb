@@ -131,9 +131,9 @@ Partial Public Class frmDpLengthWithOutAD02
 
 
             'preview모드일 경우
-            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" Then
-                ' Both branches use Screens(2), so this path needs a third monitor even though the
-                ' outer check only requires two.
+            If dpModel.dpWayMonitor = "3" And dpModel.dpway = "2" And Screens.Length >= 3 Then
+                ' Both branches use Screens(2), so this path is taken only when a third monitor
+                ' is attached.
                 DIR.dpway = "2"
                 DIR.popLocation = True
                 If Convert.ToInt32(Screens(0).Bounds.X) = 0 Then

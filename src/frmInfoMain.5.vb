@@ -158,14 +158,15 @@ Partial Public Class frmInfoMain
         '사운드 사용 
         Dim dgSound As Integer
         If chkdgSound.Checked Then
-            Dim ab As New ManagementObjectSearcher("SELECT * FROM Win32_SoundDevice")
-            If ab.Get().Count > 0 Then
+            Using ab As New ManagementObjectSearcher("SELECT * FROM Win32_SoundDevice"), abList As ManagementObjectCollection = ab.Get()
+            If abList.Count > 0 Then
                 dgSound = 1
             Else
                 Msg("이 컴퓨터에는 사운드 장치가 없습니다!!")
                 chkdgSound.Checked = False
                 dgSound = 0
             End If
+            End Using
         Else
             dgSound = 0
         End If
@@ -212,7 +213,7 @@ Partial Public Class frmInfoMain
                 If AdimgPath1 = " NULL " Then AdimgPath1 = "''"
             Else
                 If Msg("병원 정보 이미지를 변경하시겠습니까?", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                    AdimgPath1 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg1.Image), ImageFormat.Png))  '변경 
+                    AdimgPath1 = ImageToPngBlob(pb_adimg1.Image)  '변경 
                     AdimgExist1 = False
                 Else '기존거 유지 
                     AdimgPath1 = Blob_To_Str(dtlist.Rows(0)("ds_vimg1"))
@@ -221,7 +222,7 @@ Partial Public Class frmInfoMain
             End If
         Else
             If AdimgExist1 = True Then
-                AdimgPath1 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg1.Image), ImageFormat.Png)) '인서트 
+                AdimgPath1 = ImageToPngBlob(pb_adimg1.Image) '인서트 
                 AdimgExist1 = False
             Else
                 AdimgPath1 = "''"
@@ -238,7 +239,7 @@ Partial Public Class frmInfoMain
                 If AdimgPath2 = " NULL " Then AdimgPath2 = "''"
             Else
                 If Msg("병원 정보 이미지를 변경하시겠습니까?", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                    AdimgPath2 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg2.Image), ImageFormat.Png))  '변경 
+                    AdimgPath2 = ImageToPngBlob(pb_adimg2.Image)  '변경 
                     AdimgExist2 = False
                 Else '기존거 유지 
                     AdimgPath2 = Blob_To_Str(dtlist.Rows(0)("ds_vimg2"))
@@ -247,7 +248,7 @@ Partial Public Class frmInfoMain
             End If
         Else
             If AdimgExist2 = True Then
-                AdimgPath2 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg2.Image), ImageFormat.Png)) '인서트 
+                AdimgPath2 = ImageToPngBlob(pb_adimg2.Image) '인서트 
                 AdimgExist2 = False
             Else
                 AdimgPath2 = "''"
@@ -266,7 +267,7 @@ Partial Public Class frmInfoMain
                 If AdimgPath3 = " NULL " Then AdimgPath3 = "''"
             Else
                 If Msg("병원 정보 이미지를 변경하시겠습니까?", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                    AdimgPath3 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg3.Image), ImageFormat.Png))  '변경 
+                    AdimgPath3 = ImageToPngBlob(pb_adimg3.Image)  '변경 
                     AdimgExist3 = False
                 Else '기존거 유지 
                     AdimgPath3 = Blob_To_Str(dtlist.Rows(0)("ds_vimg3"))
@@ -275,7 +276,7 @@ Partial Public Class frmInfoMain
             End If
         Else
             If AdimgExist3 = True Then
-                AdimgPath3 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg3.Image), ImageFormat.Png)) '인서트 
+                AdimgPath3 = ImageToPngBlob(pb_adimg3.Image) '인서트 
                 AdimgExist3 = False
             Else
                 AdimgPath3 = "''"
@@ -292,7 +293,7 @@ Partial Public Class frmInfoMain
                 If AdimgPath4 = " NULL " Then AdimgPath4 = "''"
             Else
                 If Msg("병원 정보 이미지를 변경하시겠습니까?", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                    AdimgPath4 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg4.Image), ImageFormat.Png))  '변경 
+                    AdimgPath4 = ImageToPngBlob(pb_adimg4.Image)  '변경 
                     AdimgExist4 = False
                 Else '기존거 유지 
                     AdimgPath4 = Blob_To_Str(dtlist.Rows(0)("ds_vimg4"))
@@ -301,7 +302,7 @@ Partial Public Class frmInfoMain
             End If
         Else
             If AdimgExist4 = True Then
-                AdimgPath4 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg4.Image), ImageFormat.Png)) '인서트 
+                AdimgPath4 = ImageToPngBlob(pb_adimg4.Image) '인서트 
                 AdimgExist4 = False
             Else
                 AdimgPath4 = "''"
@@ -320,7 +321,7 @@ Partial Public Class frmInfoMain
                 If AdimgPath5 = " NULL " Then AdimgPath5 = "''"
             Else
                 If Msg("병원 정보 이미지를 변경하시겠습니까?", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
-                    AdimgPath5 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg5.Image), ImageFormat.Png))  '변경 
+                    AdimgPath5 = ImageToPngBlob(pb_adimg5.Image)  '변경 
                     AdimgExist5 = False
                 Else '기존거 유지 
                     AdimgPath5 = Blob_To_Str(dtlist.Rows(0)("ds_vimg5"))
@@ -329,7 +330,7 @@ Partial Public Class frmInfoMain
             End If
         Else
             If AdimgExist5 = True Then
-                AdimgPath5 = Blob_To_Str(ImageToBytes(New Bitmap(pb_adimg5.Image), ImageFormat.Png)) '인서트 
+                AdimgPath5 = ImageToPngBlob(pb_adimg5.Image) '인서트 
                 AdimgExist5 = False
             Else
                 AdimgPath5 = "''"
@@ -352,7 +353,7 @@ Partial Public Class frmInfoMain
 
         Dim dtListDoc As DataTable = My_SELECT(Connection, DocQuery, WSREC.DBDir)
         With sprJinRyoList.Sheets(0)
-            If dtListDoc.Rows(0)("doctor_etc11") = "" Then '디비 순서값이 지정 안되어 있으면 맘대로 
+            If dtListDoc.Rows.Count = 0 OrElse dtListDoc.Rows(0)("doctor_etc11") = "" Then '디비 순서값이 지정 안되어 있으면 맘대로 
                 For i = 0 To dtListDoc.Rows.Count - 1
                     Dim docUped As String = String.Format(" UPDATE doctor SET doctor_etc11 = '{0}' 
                              WHERE doctor_code = '{1}'  ", i + 1, SqlStrMore(Convert.ToString(dtListDoc.Rows(i)("doctor_code")), 0))
@@ -397,7 +398,7 @@ Partial Public Class frmInfoMain
                 DocLine += 1
             End With
         Next rowDoc
-        OutName = Mid(OutName, 1, Len(OutName) - 1)
+        If Len(OutName) > 0 Then OutName = Mid(OutName, 1, Len(OutName) - 1)
 
         txtHpLogo.Text = ""
         pbLogo.Image = Nothing
@@ -439,6 +440,12 @@ Partial Public Class frmInfoMain
             bytes = ms.ToArray()
         End Using
         Return bytes
+    End Function
+
+    Private Shared Function ImageToPngBlob(ByVal img As Image) As String
+        Using bmp As New Bitmap(img)
+            Return Blob_To_Str(ImageToBytes(bmp, ImageFormat.Png))
+        End Using
     End Function
 
     Private Sub addPlaylist_Click(sender As Object, e As EventArgs) Handles addPlaylist.Click

@@ -3,6 +3,7 @@
 ' none listed gives an empty collection).
 Namespace System.Management
     Public Class ManagementObjectSearcher
+        Implements IDisposable
         Private ReadOnly query As String
 
         Public Sub New(queryString As String)
@@ -24,9 +25,14 @@ Namespace System.Management
             End If
             Return New ManagementObjectCollection(cards)
         End Function
+
+        ' Nothing is held open between calls, so there is nothing to release.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObjectCollection
+        Implements IDisposable
         Private ReadOnly devices As List(Of String)
 
         Friend Sub New(devices As List(Of String))
@@ -38,5 +44,8 @@ Namespace System.Management
                 Return devices.Count
             End Get
         End Property
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 End Namespace

@@ -245,6 +245,7 @@ Partial Public Class frmInfoMain
             ' SelectedItem.
             cmbFontSize.Text = DR("ds_infofsize")
 
+            cmbFontFam.Items.Clear()
             For Each ff As FontFamily In FontFamily.Families
                 cmbFontFam.Items.Add(ff.Name)
             Next

@@ -75,8 +75,8 @@ Partial Public Class frmInfoMain
     End Sub
 
     ''' <summary>
-    ''' If the dialog is cancelled, FileName is empty. The path box is cleared before FromFile
-    ''' throws, and the catch leaves the picture and AdimgExist1 as they were. The same holds for
+    ''' If the dialog is cancelled, FileName is empty. The load throws, the catch clears the path
+    ''' box and leaves the picture and AdimgExist1 as they were. The same holds for
     ''' slots 2 to 5.
     ''' </summary>
     Private Sub btnVimgPath_Click(sender As Object, e As EventArgs) Handles btnVimgPath1.Click
@@ -84,14 +84,19 @@ Partial Public Class frmInfoMain
         dig1.Filter = "PNG|*.png|JPG|*.jpg|BMP|*.bmp"
         dig1.ShowDialog()
         Try
+            pb_adimg1.Image = System.Drawing.Bitmap.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dig1.FileName)))
             txtVimgpath1.Text = dig1.FileName
-            pb_adimg1.Image = System.Drawing.Bitmap.FromFile(dig1.FileName)
             ' img.bit always receives the image loaded last, from whichever of the five slots.
             img.bit = pb_adimg1.Image
-            ' This is reached only after FromFile succeeds, so the flag is True only for a slot
+            ' This is reached only after the load succeeds, so the flag is True only for a slot
             ' with a loaded picture.
             AdimgExist1 = True
         Catch ex As Exception
+            If dig1.FileName = "" Then
+                txtVimgpath1.Text = ""
+            Else
+                Msg(ex.Message, MessageBoxButtons.OK, 1, "")
+            End If
         End Try
     End Sub
     Private Sub btnVimgPath2_Click(sender As Object, e As EventArgs) Handles btnVimgPath2.Click
@@ -99,11 +104,16 @@ Partial Public Class frmInfoMain
         dig2.Filter = "PNG|*.png|JPG|*.jpg|BMP|*.bmp"
         dig2.ShowDialog()
         Try
+            pb_adimg2.Image = System.Drawing.Bitmap.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dig2.FileName)))
             txtVimgpath2.Text = dig2.FileName
-            pb_adimg2.Image = System.Drawing.Bitmap.FromFile(dig2.FileName)
             img.bit = pb_adimg2.Image
             AdimgExist2 = True
         Catch ex As Exception
+            If dig2.FileName = "" Then
+                txtVimgpath2.Text = ""
+            Else
+                Msg(ex.Message, MessageBoxButtons.OK, 1, "")
+            End If
         End Try
     End Sub
     Private Sub btnVimgPath3_Click(sender As Object, e As EventArgs) Handles btnVimgPath3.Click
@@ -111,11 +121,16 @@ Partial Public Class frmInfoMain
         dig3.Filter = "PNG|*.png|JPG|*.jpg|BMP|*.bmp"
         dig3.ShowDialog()
         Try
+            pb_adimg3.Image = System.Drawing.Bitmap.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dig3.FileName)))
             txtVimgpath3.Text = dig3.FileName
-            pb_adimg3.Image = System.Drawing.Bitmap.FromFile(dig3.FileName)
             img.bit = pb_adimg3.Image
             AdimgExist3 = True
         Catch ex As Exception
+            If dig3.FileName = "" Then
+                txtVimgpath3.Text = ""
+            Else
+                Msg(ex.Message, MessageBoxButtons.OK, 1, "")
+            End If
         End Try
     End Sub
     Private Sub btnVimgPath4_Click(sender As Object, e As EventArgs) Handles btnVimgPath4.Click
@@ -123,12 +138,17 @@ Partial Public Class frmInfoMain
         dig4.Filter = "PNG|*.png|JPG|*.jpg|BMP|*.bmp"
         dig4.ShowDialog()
         Try
+            pb_adimg4.Image = System.Drawing.Bitmap.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dig4.FileName)))
             txtVimgpath4.Text = dig4.FileName
-            pb_adimg4.Image = System.Drawing.Bitmap.FromFile(dig4.FileName)
             img.bit = pb_adimg4.Image
             AdimgExist4 = True
 
         Catch ex As Exception
+            If dig4.FileName = "" Then
+                txtVimgpath4.Text = ""
+            Else
+                Msg(ex.Message, MessageBoxButtons.OK, 1, "")
+            End If
         End Try
     End Sub
     Private Sub btnVimgPath5_Click(sender As Object, e As EventArgs) Handles btnVimgPath5.Click
@@ -136,11 +156,16 @@ Partial Public Class frmInfoMain
         dig5.Filter = "PNG|*.png|JPG|*.jpg|BMP|*.bmp"
         dig5.ShowDialog()
         Try
+            pb_adimg5.Image = System.Drawing.Bitmap.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(dig5.FileName)))
             txtVimgpath5.Text = dig5.FileName
-            pb_adimg5.Image = System.Drawing.Bitmap.FromFile(dig5.FileName)
             img.bit = pb_adimg5.Image
             AdimgExist5 = True
         Catch ex As Exception
+            If dig5.FileName = "" Then
+                txtVimgpath5.Text = ""
+            Else
+                Msg(ex.Message, MessageBoxButtons.OK, 1, "")
+            End If
         End Try
     End Sub
     ''' <summary>

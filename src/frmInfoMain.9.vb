@@ -38,6 +38,7 @@ Partial Public Class frmInfoMain
 
                     With sprJinRyoList.Sheets(0)
                         .RowCount = 0
+                        resetRow = 0
                         Dim sgSQL As String
                         ' A doctor is listed when active today: either no stop date and a start on
                         ' or before today, or a stop date on or after today. yyyyMMdd strings
@@ -187,12 +188,12 @@ Partial Public Class frmInfoMain
 
                     If WSREC.DBEtc = "3" Then
                         '우선 초기화
-                        For d As Integer = 0 To sSelDoc.Count - 1
+                        For d As Integer = 0 To sprJinRyoList.Sheets(0).RowCount - 1
                             sprJinRyoList.Sheets(0).Cells(d, 0).Value = False
                         Next
                         '체크표시
                         For d As Integer = 0 To sSelDoc.Count - 1
-                            For i As Integer = 0 To sSelDoc.Count - 1
+                            For i As Integer = 0 To sprJinRyoList.Sheets(0).RowCount - 1
                                 If sSelDoc(d) = sprJinRyoList.Sheets(0).Cells(i, 1).Value Then
                                     sprJinRyoList.Sheets(0).Cells(i, 0).Value = True
                                 End If
@@ -201,12 +202,12 @@ Partial Public Class frmInfoMain
 
                     ElseIf WSREC.DBEtc = "4" Then
                         '우선 초기화
-                        For d As Integer = 0 To sSelDoc.Count - 2
+                        For d As Integer = 0 To sprJinRyoList.Sheets(0).RowCount - 1
                             sprJinRyoList.Sheets(0).Cells(d, 0).Value = False
                         Next
                         '체크표시
                         For d As Integer = 0 To sSelDoc.Count - 1
-                            For i As Integer = 0 To sSelDoc.Count - 2
+                            For i As Integer = 0 To sprJinRyoList.Sheets(0).RowCount - 1
                                 If sSelDoc(d) = sprJinRyoList.Sheets(0).Cells(i, 1).Value Then
                                     sprJinRyoList.Sheets(0).Cells(i, 0).Value = True
                                 End If
@@ -215,7 +216,7 @@ Partial Public Class frmInfoMain
 
                         'CheckBox 가 휴진일 경우 진료행 전체를
                         '비지정
-                        For d As Integer = 0 To sSelDoc.Count - 2
+                        For d As Integer = 0 To sprJinRyoList.Sheets(0).RowCount - 1
                             If sprJinRyoList.Sheets(0).Cells(d, 0).Value = False Then
                                 sprJinRyoList.Sheets(0).Cells(d, sprJinRyoList.Sheets(0).Columns("상태").Index).Value = ""
                             End If

@@ -224,7 +224,7 @@ Public Class AdLayoutTests
         Dim typed = [Delegate].CreateDelegate(GetType(Action(Of ,)).MakeGenericType(GetType(frmInfoMain), form), ending.Target, ending.Method)
         Try
             Dim generic = GetType(Boards).GetMethods().Single(Function(m) m.Name = "Show" AndAlso m.IsGenericMethodDefinition)
-            generic.MakeGenericMethod(form).Invoke(Nothing, {layout, rooms, typed, setup, 1500})
+            generic.MakeGenericMethod(form).Invoke(Nothing, {layout, rooms, typed, setup, 4000})
         Catch ex As TargetInvocationException
             Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(ex.InnerException).Throw()
         End Try

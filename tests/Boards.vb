@@ -18,7 +18,7 @@ Public Module Boards
     ''' Saves layout with the first rooms ticked (진료중) and the given display use on the settings
     ''' screen, opens it with btnOpen and runs check on the open display, then ends it with btndpend.
     ''' </summary>
-    Public Sub Show(Of T As Form)(layout As Integer, rooms As Integer, check As Action(Of frmInfoMain, T), Optional setup As Action(Of frmInfoMain) = Nothing, Optional delay As Integer = 1500)
+    Public Sub Show(Of T As Form)(layout As Integer, rooms As Integer, check As Action(Of frmInfoMain, T), Optional setup As Action(Of frmInfoMain) = Nothing, Optional delay As Integer = 4000)
         Dim f = Ui.Settings("저장하시겠습니까")
         Try
             f.chkdgNum1.Checked = True

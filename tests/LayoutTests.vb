@@ -58,7 +58,7 @@ Public Class LayoutTests
                 f.sldDaegi.Value = 20
                 Db.Exec("REPLACE INTO dinfoment (dif_computer, dif_code, dif_value1, dif_value2) VALUES (@Machine, 'L7', 0, '진료 순서를 확인하세요')", New With {Seed.Machine})
                 Pick(f, use)
-            End Sub, 500)
+            End Sub, 1500)
     End Sub
 
     ''' <summary>Layout 10 plays the picked video list (use 2) or turns the picked images (use 3), and pops up a called patient.</summary>

@@ -265,11 +265,10 @@ Daegirepeat:
              AND (jd_check = '0' or jd_check = '2') AND jd_etc5 = '1' ORDER BY jd_time "
             If DpQueryFirst(Of Boolean)(mycon, sql, New With {.Ymd = nowymd}, "cs2002") Then
                 sql = " UPDATE jd SET jd_etc5 = NULL
-               WHERE jd_chart = @Chart 
-               AND jd_time = @jdTime
+               WHERE jd_etc5 = '1'
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
-                DpExecute(mycon, sql, New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = nowymd}, "cs2002")
+                DpExecute(mycon, sql, New With {.Ymd = nowymd}, "cs2002")
             End If
 
             ' This picks called patients (jd_check '3') not yet announced. The loop keeps the last
@@ -355,7 +354,6 @@ Daegirepeat:
                WHERE jd_chart = @Chart
                AND jd_time = @jdTime "
                 DpExecute(mycon, sql, New With {.Chart = ChartNO, .jdTime = myTime}, "cs2002")
-                DIR.chart = ChartNO : DIR.jdTime = myTime
             End If
             isOpenForm = False
         End If

@@ -314,14 +314,13 @@ jump:
 
         If modCommon.DpQueryFirst(Of Boolean)(mycon, sql, New With {.Ymd = curYmd}, "cs2002") = True Then
             sql = " UPDATE jd SET jd_etc5 = NULL
-               WHERE jd_chart = @Chart 
-               AND jd_time = @jdTime
+               WHERE jd_etc5 = '1'
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
 
             modCommon.DpExecute(mycon,
                                 sql,
-                                New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = curYmd},
+                                New With {.Ymd = curYmd},
                                 "cs2002")
         End If
 
@@ -419,7 +418,6 @@ jump:
                       sql,
                       New With {.Chart = jdPChart, .jdTime = jdPTime},
                       "cs2002")
-            DIR.chart = jdPChart : DIR.jdTime = jdPTime
         End If
 
         isOpenForm = False

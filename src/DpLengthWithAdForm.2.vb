@@ -358,12 +358,11 @@ Partial Public Class DpLengthWithAdForm
         If modCommon.DpQueryFirst(Of Boolean)(mycon, SQL1, New With {.Ymd = pYmd}, "cs2002") Then
 
             SQL1 = " UPDATE jd SET jd_etc5 = NULL
-               WHERE jd_chart = @Chart 
-               AND jd_time = @jdTime
+               WHERE jd_etc5 = '1'
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
 
-            modCommon.DpExecute(mycon, SQL1, New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = pYmd}, "cs2002")
+            modCommon.DpExecute(mycon, SQL1, New With {.Ymd = pYmd}, "cs2002")
 
         End If
 
@@ -463,7 +462,6 @@ Partial Public Class DpLengthWithAdForm
                AND jd_time = @jdTime "
 
             modCommon.DpExecute(mycon, SQL1, New With {.Chart = pChart, .jdTime = pTime}, "cs2002")
-            DIR.chart = pChart : DIR.jdTime = pTime
 
         End If
 

@@ -183,7 +183,7 @@ Public Class frmDpLayout10
             If odt.Rows.Count <> 0 Then
                 Dim strEtc5 As String
                 strEtc5 = " UPDATE jd SET jd_etc5 = null "
-                strEtc5 &= String.Format(" WHERE jd_chart = '{0}' AND jd_time = '{1}' AND (jd_check = '2' or jd_check = '0') AND jd_ymd = '{2}' ", MySqlHelper.EscapeString(DIR.chart & ""), MySqlHelper.EscapeString(DIR.jdTime & ""), today)
+                strEtc5 &= String.Format(" WHERE jd_etc5 = '1' AND (jd_check = '2' or jd_check = '0') AND jd_ymd = '{0}' ", today)
                 My_EXECUTE(mycon, strEtc5, WSREC.DBDir)
             End If
             strSQL = " SELECT jd_jinchal AS jinchal, jd_chart AS chart, jd_suname AS suname,  jd_time AS jdtime, jd_check AS jdcheck, jd_boryu, jd_etc5 "

@@ -247,10 +247,10 @@ Public Class frmDpLayout12
             '전송여부 null 해주기  ->  팝업 계속 주기적으로 뜨는 현상발생.
             If dt1.Rows.Count <> 0 Then
 
-                ' Runs only when today still has a waiting row marked '1'; it clears the mark on
-                ' the chart and time last popped up.
+                ' Runs only when today still has a waiting row marked '1'; it clears every such
+                ' mark.
                 alterQ = " UPDATE jd SET jd_etc5 = null "
-                alterQ = alterQ & String.Format(" WHERE jd_chart = '{0}' AND jd_time = '{1}'", SqlText(DIR.chart), SqlText(DIR.jdTime)) &
+                alterQ = alterQ & " WHERE jd_etc5 = '1'" &
                             " AND (jd_check = '2' or jd_check = '0') AND jd_ymd = '" & nToday & "' "
 
                 My_EXECUTE(mycon, alterQ, WSREC.DBDir)

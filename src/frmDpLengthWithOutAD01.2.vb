@@ -286,11 +286,10 @@ Partial Public Class frmDpLengthWithOutAD01
         bResult = DpQueryFirst(Of Boolean)(mycon, mySql, New With {.Ymd = ymd}, "cs2002")
         If bResult Then
             mySql = " UPDATE jd SET jd_etc5 = NULL
-               WHERE jd_chart = @Chart 
-               AND jd_time = @jdTime
+               WHERE jd_etc5 = '1'
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
-            DpExecute(mycon, mySql, New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = ymd}, "cs2002")
+            DpExecute(mycon, mySql, New With {.Ymd = ymd}, "cs2002")
         End If
 
         'jd에 대기환자가 있는지 확인
@@ -351,7 +350,6 @@ Partial Public Class frmDpLengthWithOutAD01
                WHERE jd_chart = @Chart
                AND jd_time = @jdTime "
             DpExecute(mycon, mySql, New With {.Chart = myChart, .jdTime = myTime}, "cs2002")
-            DIR.chart = myChart : DIR.jdTime = myTime
 
         End If
         '--------------------------------------------------------------

@@ -248,11 +248,10 @@ aNext:
              AND (jd_check = '0' or jd_check = '2') AND jd_etc5 = '1' ORDER BY jd_time "
         If DpQueryFirst(Of Boolean)(mycon, ChkDeleteJIC, New With {.Ymd = yymmdd}, "cs2002") Then
             ChkDeleteJIC = " UPDATE jd SET jd_etc5 = NULL
-               WHERE jd_chart = @Chart 
-               AND jd_time = @jdTime
+               WHERE jd_etc5 = '1'
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
-            DpExecute(mycon, ChkDeleteJIC, New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = yymmdd}, "cs2002")
+            DpExecute(mycon, ChkDeleteJIC, New With {.Ymd = yymmdd}, "cs2002")
         End If
 
         ' Called visits (jd_check '3') from today that have not been flagged yet, where jd_etc5 is
@@ -318,7 +317,6 @@ aNext:
                WHERE jd_chart = @Chart
                AND jd_time = @jdTime "
             DpExecute(mycon, ChkDeleteJIC, New With {.Chart = chkChart, .jdTime = chkTime}, "cs2002")
-            DIR.chart = chkChart : DIR.jdTime = chkTime
         End If
         isOpenForm = False
     End Sub

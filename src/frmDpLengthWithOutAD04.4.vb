@@ -317,11 +317,10 @@ NextPage:
 
         If isPopup Then
             SqlA = " UPDATE jd SET jd_etc5 = NULL
-               WHERE jd_chart = @Chart 
-               AND jd_time = @jdTime
+               WHERE jd_etc5 = '1'
                AND (jd_check = '2' or jd_check = '0') 
                AND jd_ymd = @Ymd "
-            DpExecute(mycon, SqlA, New With {.Chart = DIR.chart, .jdTime = DIR.jdTime, .Ymd = Ymd}, "cs2002")
+            DpExecute(mycon, SqlA, New With {.Ymd = Ymd}, "cs2002")
         End If
         '' 입실처리(안과 or oph) 에서 처리 했기 때문에 제외
         ' oph면 ???
@@ -386,7 +385,6 @@ NextPage:
                WHERE jd_chart = @Chart
                AND jd_time = @jdTime "
             DpExecute(mycon, SqlA, New With {.Chart = jdChart, .jdTime = jdTime}, "cs2002")
-            DIR.chart = jdChart : DIR.jdTime = jdTime
         End If
         isOpenForm = False
     End Sub

@@ -197,6 +197,7 @@ Public Class frmDpLayout10
                 DIR.jdTime = odr("jdtime")
 
                 callUp = Trim(odr("jd_etc5") & "")
+                Exit For
             Next
             If odt.Rows.Count <> 0 Then
                 If isOpenForm = False Then

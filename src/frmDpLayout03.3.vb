@@ -222,8 +222,10 @@ Partial Public Class frmDpLayout03
                 Dim dt1 As DataTable
                 dt1 = My_SELECT(mycon, sSql, WSREC.DBDir)
 
-                ' Expects a matching doctor; an empty result throws here.
-                .di.Jinryo = dt1.Rows(0)("doctor_myung")
+                ' The room name is set only when a matching doctor row exists.
+                If dt1.Rows.Count <> 0 Then
+                    .di.Jinryo = dt1.Rows(0)("doctor_myung")
+                End If
 
 
                 If DIR.nameprotect = 0 Then

@@ -222,7 +222,9 @@ Public Class frmDpLayout10
                         strSQL_드 &= " ORDER BY doctor_code ASC, doctor_ymd DESC "
                         Dim odt_드 As DataTable = My_SELECT(mycon, strSQL_드, WSREC.DBDir)
 
-                        .di.Jinryo = odt_드.Rows(0)("doctor_myung")
+                        If odt_드.Rows.Count <> 0 Then
+                            .di.Jinryo = odt_드.Rows(0)("doctor_myung")
+                        End If
 
                         If DIR.nameprotect = 0 Then
                             .di.Name = odt.Rows(0)("suname")

@@ -64,6 +64,8 @@ Partial Public Class DayLengthAdForm
                             lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
                             lbljinIng(alpha)(pNum).Text = "검사완료"
+                        Else
+                            lbljinIng(alpha)(pNum).Text = ""
                         End If
 
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
@@ -104,6 +106,8 @@ Partial Public Class DayLengthAdForm
                             lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
                             lbljinIng(alpha)(pNum).Text = "검사완료"
+                        Else
+                            lbljinIng(alpha)(pNum).Text = ""
                         End If
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
                         pnljiningback(alpha)(pNum).Visible = True

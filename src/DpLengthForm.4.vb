@@ -227,8 +227,8 @@ Partial Public Class DpLengthForm
                            pnljiningback(alpha)(pNum).Style.BackColor1.Color = Color.FromArgb(96, 106, 25)
                            pnljiningback(alpha)(pNum).Style.BackColor2.Color = Color.FromArgb(96, 106, 25)
 
-                           ' If no xray/lab pair below matches, the panel turns green but keeps
-                           ' its earlier text.
+                           ' If no xray/lab pair below matches, the panel turns green and the
+                           ' label is left empty.
                            If Trim(dt1.Rows(num - 1)("jd_xray") & "") = "1" And Trim(dt1.Rows(num - 1)("jd_lab") & "") = "0" Then
 
                                lbljinIng(alpha)(pNum).Text = "촬영완료"
@@ -237,6 +237,8 @@ Partial Public Class DpLengthForm
                                lbljinIng(alpha)(pNum).Text = "검사완료"
                            ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") & "") = "1" Then
                                lbljinIng(alpha)(pNum).Text = "검사완료"
+                           Else
+                               lbljinIng(alpha)(pNum).Text = ""
                            End If
                        ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
                            pnljiningback(alpha)(pNum).Visible = True
@@ -280,6 +282,8 @@ Partial Public Class DpLengthForm
                                lbljinIng(alpha)(pNum).Text = "검사완료"
                            ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") & "") = "1" Then
                                lbljinIng(alpha)(pNum).Text = "검사완료"
+                           Else
+                               lbljinIng(alpha)(pNum).Text = ""
                            End If
                        ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
 

@@ -80,6 +80,8 @@ Partial Public Class frmDpLengthWithOutAD01
                                 Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                             ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then   '10  	검사완료
                                 Me.lbljinIng(alpha)(pNum).Text = "검사완료"
+                            Else
+                                Me.lbljinIng(alpha)(pNum).Text = ""
                             End If
 
 
@@ -130,6 +132,8 @@ Partial Public Class frmDpLengthWithOutAD01
                             Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then   '10  	검사완료
                             Me.lbljinIng(alpha)(pNum).Text = "검사완료"
+                        Else
+                            Me.lbljinIng(alpha)(pNum).Text = ""
                         End If
 
 

@@ -73,6 +73,8 @@ Partial Public Class frmDpLengthWithOutAD04
                             Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
                             Me.lbljinIng(alpha)(pNum).Text = "검사완료"
+                        Else
+                            Me.lbljinIng(alpha)(pNum).Text = ""
                         End If
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then  '예약인 경우
                         Me.pnljiningback(alpha)(pNum).Visible = True
@@ -111,6 +113,8 @@ Partial Public Class frmDpLengthWithOutAD04
                             Me.lbljinIng(alpha)(pNum).Text = "검사완료"
                         ElseIf Trim(dt1.Rows(num - 1)("jd_xray") & "") = "0" And Trim(dt1.Rows(num - 1)("jd_lab") = "1") Then
                             Me.lbljinIng(alpha)(pNum).Text = "검사완료"
+                        Else
+                            Me.lbljinIng(alpha)(pNum).Text = ""
                         End If
                     ElseIf Trim(dt1.Rows(num - 1)("jd_etc8") & "") = "1" Then
                         Me.pnljiningback(alpha)(pNum).Visible = True

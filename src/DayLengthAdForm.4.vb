@@ -133,12 +133,11 @@ Partial Public Class DayLengthAdForm
         ' Reads through the shared connection object and the database named in WSREC.DBDir.
         Using reader As MySqlDataReader = MyReader(mycon, Query, WSREC.DBDir)
             While reader.Read()
-                ' Only the first matching row decides the result; later rows for the same
-                ' chart and day are never read.
+                ' Each row for the day is read until one is an open exam.
                 If reader("ee_chk") <> "1" And reader("ee_state") <> "" Then
                     Return True
                 Else
-                    Return False
+                    Continue While
                 End If
             End While
         End Using

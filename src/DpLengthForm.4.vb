@@ -304,8 +304,8 @@ Partial Public Class DpLengthForm
 #End Region
 
 	''' <summary>
-	''' Only the first matching row decides. It returns True when ee_chk is not "1" and ee_state
-	''' is non-empty. No row returns False.
+	''' It returns True when any row has ee_chk other than "1" and a non-empty ee_state. No such
+	''' row returns False.
 	''' </summary>
 	Private Function EyeexamChk(Chart As String) As Boolean
 		Dim today As String = Date.Now.ToString("yyyyMMdd")
@@ -317,7 +317,7 @@ Partial Public Class DpLengthForm
 				If idr("ee_chk") <> "1" And idr("ee_state") <> "" Then
 					Return True
 				Else
-					Return False
+					Continue While
 				End If
 			End While
 		End Using

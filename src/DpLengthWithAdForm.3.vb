@@ -287,8 +287,8 @@ Partial Public Class DpLengthWithAdForm
    End Sub
 
    ''' <summary>
-   ''' Only the first of today's non-cancelled exam rows decides the result. If there are no rows,
-   ''' the result is False.
+   ''' True when any of today's non-cancelled exam rows is open. If there are no rows, the result
+   ''' is False.
    ''' </summary>
    Private Function EyeexamChk(Chart As String) As Boolean
       Dim SQL As String
@@ -300,7 +300,7 @@ Partial Public Class DpLengthWithAdForm
             If reader("ee_chk") <> "1" And reader("ee_state") <> "" Then
                Return True
             Else
-               Return False
+               Continue While
             End If
          End While
       End Using

@@ -140,8 +140,8 @@ Partial Public Class frmDpLayout03
   End Sub
 
   ''' <summary>
-  ''' Returns True only when the first of today's rows for this chart has ee_chk other than "1" and
-  ''' a non-empty ee_state. With no rows the loop never runs and the function returns its default,
+  ''' Returns True when any of today's rows for this chart has ee_chk other than "1" and a
+  ''' non-empty ee_state. With no rows the loop never runs and the function returns its default,
   ''' False.
   ''' </summary>
   Private Function EyeexamChk(ByVal Chart As String) As Boolean
@@ -153,11 +153,10 @@ Partial Public Class frmDpLayout03
       While dw.Read()
         If dw("ee_chk") <> "1" And dw("ee_state") <> "" Then
           EyeexamChk = True
+          Exit While
         Else
           EyeexamChk = False
         End If
-        ' Only the first row read decides the result.
-        Exit While
       End While
     End Using
   End Function

@@ -156,7 +156,7 @@ Partial Public Class frmDpLengthWithOutAD01
 
 
     ''' <summary>
-    ''' Only the first matching row decides, and no row gives False. Rows with ee_dc "1" are
+    ''' Any open exam row gives True, and no such row gives False. Rows with ee_dc "1" are
     ''' excluded.
     ''' </summary>
     Private Function EyeexamChk(Chart As String) As Boolean
@@ -175,7 +175,7 @@ Partial Public Class frmDpLengthWithOutAD01
                 If rs("ee_chk") <> "1" And rs("ee_state") <> "" Then
                     Return True
                 Else
-                    Return False
+                    Continue While
                 End If
 
             End While

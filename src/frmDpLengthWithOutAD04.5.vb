@@ -145,13 +145,13 @@ Partial Public Class frmDpLengthWithOutAD04
         sSql = String.Format(" SELECT ee_chk, ee_state FROM eyeexam WHERE ee_chart = '{0}' AND ee_ymd = '{1}' AND ee_dc <> '1' ", MySqlHelper.EscapeString(Chart & ""), Values)
 
         Using drd As MySqlDataReader = MyReader(mycon, sSql, WSREC.DBDir)
-            ' Only the first returned row decides the result, because both branches return. It is
-            ' True when ee_chk is not "1" and ee_state is non-empty.
+            ' Every returned row is checked until one has ee_chk other than "1" and a non-empty
+            ' ee_state.
             While drd.Read
                 If drd("ee_chk") <> "1" And drd("ee_state") <> "" Then
                     Return True
                 Else
-                    Return False
+                    Continue While
                 End If
             End While
         End Using

@@ -103,10 +103,6 @@ Partial Public Class DayLengthAdForm
                     Else
                         Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(1).Bounds.X))
                     End If
-                Else
-                    ' Declining returns here, so neither the video or slideshow nor the skin
-                    ' colours below are applied.
-                    Exit Sub
                 End If
             End If
 

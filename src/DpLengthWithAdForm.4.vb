@@ -99,11 +99,8 @@ Partial Public Class DpLengthWithAdForm
                     Me.Location = New Point(Convert.ToInt32(allDisplay(1).Bounds.X))
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
-                ' Any answer other than Yes leaves ConfigureForm at once, so no advert playback
-                ' starts and no skin colours are applied.
-                If Msg("저장된 화면표시 모니터와 다릅니다. 체크한 모니터로 화면을 띄우겠습니까?", MessageBoxButtons.YesNo, 1, "") <> Windows.Forms.DialogResult.Yes Then
-                    Exit Sub
-                Else
+                ' Any answer other than Yes only skips the move.
+                If Msg("저장된 화면표시 모니터와 다릅니다. 체크한 모니터로 화면을 띄우겠습니까?", MessageBoxButtons.YesNo, 1, "") = Windows.Forms.DialogResult.Yes Then
                     DIR.dpway = "0"
                     DIR.popLocation = False
                     If Convert.ToInt32(allDisplay(0).Bounds.X) = 0 Then

@@ -75,7 +75,7 @@ Partial Public Class frmDpLengthWithOutAD01
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
                 ' This prompt appears when the saved monitor is the other one. Answering No
-                ' returns at once, so neither the location nor the skin colours below are applied.
+                ' leaves the location as it is.
                 If Msg("저장된 화면표시 모니터와 다릅니다. 체크한 모니터로 화면을 띄우겠습니까?", MessageBoxButtons.YesNo, 1, "") = Windows.Forms.DialogResult.Yes Then
                     DIR.dpway = "0"
                     DIR.popLocation = False
@@ -84,8 +84,6 @@ Partial Public Class frmDpLengthWithOutAD01
                     Else
                         Me.Location = screens(1).Bounds.Location
                     End If
-                Else
-                    Exit Sub
                 End If
             End If
 

@@ -99,10 +99,6 @@ Partial Public Class frmDpLengthWithOutAD02
                     Else
                         Me.Location = New Point(Convert.ToInt32(Screens(1).Bounds.X))
                     End If
-                Else
-                    ' Answering No returns from the whole method, so the skin colours below are
-                    ' not applied either and the panels keep their designer colours.
-                    Exit Sub
                 End If
             End If
 

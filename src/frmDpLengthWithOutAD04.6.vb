@@ -81,9 +81,6 @@ Partial Public Class frmDpLengthWithOutAD04
                     Else
                         Me.Location = New System.Drawing.Point(Convert.ToInt32(LISTSC(1).Bounds.X))
                     End If
-                Else
-                    ' Leaves the form where it is and also skips the colour theme at the end.
-                    Exit Sub
                 End If
             End If
 
@@ -98,7 +95,7 @@ Partial Public Class frmDpLengthWithOutAD04
                     Me.Location = New System.Drawing.Point(LISTSC(0).Bounds.X, LISTSC(0).Bounds.Y)
                 End If
             ElseIf dpModel.dpWayMonitor = "2" And dpModel.dpway = "0" Then
-                ' Unlike the prompt for choice "1", answering No here falls through, so the colour
+                ' As with the prompt for choice "1", answering No here falls through, so the colour
                 ' theme is still applied.
                 If Msg("저장된 화면표시 모니터와 다릅니다. 체크한 모니터로 화면을 띄우겠습니까?", MessageBoxButtons.YesNo, 1, "") = DialogResult.Yes Then
                     Me.DIR.dpway = "1"

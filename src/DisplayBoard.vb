@@ -30,7 +30,7 @@ Friend Module DisplayBoard
 
     ''' <summary>The clock of a board (its Timer1).</summary>
     Sub ShowClock(lblTime As Control, lblDate As Control)
-        lblTime.Text = Format(DateTime.Now, FormatDateTime(DateTime.Now, DateFormat.LongTime))
+        lblTime.Text = FormatDateTime(DateTime.Now, DateFormat.LongTime)
         lblDate.Text = Format(DateTime.Now, "yyyy-MM-dd")
     End Sub
 

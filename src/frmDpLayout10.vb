@@ -291,7 +291,7 @@ Public Class frmDpLayout10
     End Sub
 
     Private Sub Timer1_Tick_1(sender As Object, e As EventArgs) Handles Timer1.Tick
-        lblTime.Text = Format(DateTime.Now, FormatDateTime(Now, DateFormat.LongTime))
+        lblTime.Text = FormatDateTime(DateTime.Now, DateFormat.LongTime)
         lblDate.Text = Format(DateTime.Now, "yyyy-MM-dd")
     End Sub
 

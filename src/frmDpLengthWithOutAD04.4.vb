@@ -526,7 +526,7 @@ NextPage:
 
         Dim Ymd As String
         Ymd = Format(DateTime.Now, "yyyyMMdd")
-        If Not Strings.Right(jjs(Me.PageIndex * 1 + countNum), 1) Is Nothing Then
+        If Strings.Right(jjs(Me.PageIndex * 1 + countNum), 1) <> "" Then
             ' The last character of the room state picks the header. "A" shows the room number
             ' normally, "B" shows "휴진" on black and "C" shows "수술중" on black.
             Select Case Strings.Right(jjs(PageIndex * 1 + countNum), 1)

@@ -86,9 +86,9 @@ Partial Public Class AdDisplayForm
                 ' Mode 1 uses the screen whose left edge is at 0. Mode 2 uses the other of the
                 ' first two screens.
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(screens(0).Bounds.X))
+                    Me.Location = screens(0).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(screens(1).Bounds.X))
+                    Me.Location = screens(1).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
                 ' Declining only skips the move, as with the similar prompt for monitor 2.
@@ -97,9 +97,9 @@ Partial Public Class AdDisplayForm
                     DIR.dpway = "0"
                     DIR.popLocation = False
                     If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                        Me.Location = New Point(Convert.ToInt32(screens(0).Bounds.X))
+                        Me.Location = screens(0).Bounds.Location
                     Else
-                        Me.Location = New Point(Convert.ToInt32(screens(1).Bounds.X))
+                        Me.Location = screens(1).Bounds.Location
                     End If
                 End If
             End If
@@ -108,9 +108,9 @@ Partial Public Class AdDisplayForm
                 DIR.dpway = "1"
                 DIR.popLocation = True '카운트다운이후 전체화면으로 전환 
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(screens(1).Bounds.X))
+                    Me.Location = screens(1).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(screens(0).Bounds.X))
+                    Me.Location = screens(0).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "2" And dpModel.dpway = "0" Then
                 If Msg("저장된 화면표시 모니터와 다릅니다. 체크한 모니터로 화면을 띄우겠습니까?",
@@ -118,9 +118,9 @@ Partial Public Class AdDisplayForm
                     DIR.dpway = "1"
                     DIR.popLocation = True '카운트다운이후 전체화면으로 전환 
                     If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                        Me.Location = New Point(Convert.ToInt32(screens(1).Bounds.X))
+                        Me.Location = screens(1).Bounds.Location
                     Else
-                        Me.Location = New Point(Convert.ToInt32(screens(0).Bounds.X))
+                        Me.Location = screens(0).Bounds.Location
                     End If
                 End If
             End If
@@ -131,9 +131,9 @@ Partial Public Class AdDisplayForm
                 DIR.dpway = "2"
                 DIR.popLocation = True '카운트다운이후 전체화면으로 전환 
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(screens(2).Bounds.X))
+                    Me.Location = screens(2).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(screens(2).Bounds.X))
+                    Me.Location = screens(2).Bounds.Location
                 End If
             End If
 

@@ -86,11 +86,9 @@ Partial Public Class DayLengthAdForm
                 ' Choice "1" picks whichever of the first two screens has its left edge at X = 0,
                 ' and choice "2" below picks the other one.
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                    ' The single-integer Point constructor takes X from the low 16 bits and Y from
-                    ' the high 16 bits, so an X of 1920 gives (1920, 0).
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(0).Bounds.X))
+                    Me.Location = screens(0).Bounds.Location
                 Else
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(1).Bounds.X))
+                    Me.Location = screens(1).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
                 If Msg("저장된 화면표시 모니터와 다릅니다. 체크한 모니터로 화면을 띄우겠습니까?",
@@ -99,9 +97,9 @@ Partial Public Class DayLengthAdForm
 
                     DIR.popLocation = False
                     If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                        Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(0).Bounds.X))
+                        Me.Location = screens(0).Bounds.Location
                     Else
-                        Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(1).Bounds.X))
+                        Me.Location = screens(1).Bounds.Location
                     End If
                 End If
             End If
@@ -110,9 +108,9 @@ Partial Public Class DayLengthAdForm
                 DIR.dpway = "1"
                 DIR.popLocation = True
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(1).Bounds.X))
+                    Me.Location = screens(1).Bounds.Location
                 Else
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(0).Bounds.X))
+                    Me.Location = screens(0).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "2" And dpModel.dpway = "0" Then
                 ' Declining here keeps the current location and the saved DIR.dpway, and setup
@@ -123,9 +121,9 @@ Partial Public Class DayLengthAdForm
                     DIR.popLocation = True
 
                     If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                        Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(1).Bounds.X))
+                        Me.Location = screens(1).Bounds.Location
                     Else
-                        Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(0).Bounds.X))
+                        Me.Location = screens(0).Bounds.Location
                     End If
                 End If
 
@@ -137,9 +135,9 @@ Partial Public Class DayLengthAdForm
                 DIR.dpway = "2"
                 DIR.popLocation = True
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(2).Bounds.X))
+                    Me.Location = screens(2).Bounds.Location
                 Else
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(2).Bounds.X))
+                    Me.Location = screens(2).Bounds.Location
                 End If
 
             End If

@@ -86,13 +86,12 @@ Partial Public Class DpLengthForm
                 Me.DIR.dpway = "0"
                 Me.DIR.popLocation = False
 
-                ' If the first screen starts at X = 0, the window goes there, otherwise it goes to
-                ' the second screen. The one-integer Point constructor packs X into the low 16
-                ' bits and Y into the high 16 bits, so for an X of 0 to 32767 the Y is 0.
+                ' If the first screen starts at X = 0, the window goes to its top-left corner,
+                ' otherwise to the second screen's.
                 If Convert.ToInt32(allScreens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(allScreens(0).Bounds.X)
+                    Me.Location = allScreens(0).Bounds.Location
                 Else
-                    Me.Location = New Point(allScreens(1).Bounds.X)
+                    Me.Location = allScreens(1).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
                 '화면표시모니터와 다를 때
@@ -102,9 +101,9 @@ Partial Public Class DpLengthForm
                 Me.DIR.popLocation = False
 
                 If Convert.ToInt32(allScreens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(allScreens(0).Bounds.X)
+                    Me.Location = allScreens(0).Bounds.Location
                 Else
-                    Me.Location = New Point(allScreens(1).Bounds.X)
+                    Me.Location = allScreens(1).Bounds.Location
                 End If
                 End If
             End If
@@ -116,9 +115,9 @@ Partial Public Class DpLengthForm
                 ' This mirrors the "1" case: the window goes to whichever of the first two screens
                 ' does not start at X = 0.
                 If Convert.ToInt32(allScreens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(allScreens(1).Bounds.X)
+                    Me.Location = allScreens(1).Bounds.Location
                 Else
-                    Me.Location = New Point(allScreens(0).Bounds.X)
+                    Me.Location = allScreens(0).Bounds.Location
                 End If
 
             ElseIf dpModel.dpWayMonitor = "2" And dpModel.dpway = "0" Then
@@ -128,9 +127,9 @@ Partial Public Class DpLengthForm
                     Me.DIR.popLocation = True
 
                     If Convert.ToInt32(allScreens(0).Bounds.X) = 0 Then
-                        Me.Location = New Point(allScreens(1).Bounds.X)
+                        Me.Location = allScreens(1).Bounds.Location
                     Else
-                        Me.Location = New Point(allScreens(0).Bounds.X)
+                        Me.Location = allScreens(0).Bounds.Location
                     End If
                 End If
             End If
@@ -141,9 +140,9 @@ Partial Public Class DpLengthForm
                 Me.DIR.popLocation = True
 
                 If Convert.ToInt32(allScreens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(allScreens(2).Bounds.X)
+                    Me.Location = allScreens(2).Bounds.Location
                 Else
-                    Me.Location = New Point(allScreens(2).Bounds.X)
+                    Me.Location = allScreens(2).Bounds.Location
                 End If
             End If
         End If

@@ -92,11 +92,9 @@ Partial Public Class DpLengthWithAdForm
                 ' index in AllScreens. Choice "1" opens there, and choice "2" opens on the other
                 ' of the first two screens.
                 If Convert.ToInt32(allDisplay(0).Bounds.X) = 0 Then
-                    ' The single-Int32 Point constructor packs X into the low 16 bits and Y into
-                    ' the high 16 bits, so a bound X of 1920 gives (1920, 0).
-                    Me.Location = New Point(Convert.ToInt32(allDisplay(0).Bounds.X))
+                    Me.Location = allDisplay(0).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(allDisplay(1).Bounds.X))
+                    Me.Location = allDisplay(1).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
                 ' Any answer other than Yes only skips the move.
@@ -104,9 +102,9 @@ Partial Public Class DpLengthWithAdForm
                     DIR.dpway = "0"
                     DIR.popLocation = False
                     If Convert.ToInt32(allDisplay(0).Bounds.X) = 0 Then
-                        Me.Location = New Point(Convert.ToInt32(allDisplay(0).Bounds.X))
+                        Me.Location = allDisplay(0).Bounds.Location
                     Else
-                        Me.Location = New Point(Convert.ToInt32(allDisplay(1).Bounds.X))
+                        Me.Location = allDisplay(1).Bounds.Location
                     End If
                 End If
             End If
@@ -115,9 +113,9 @@ Partial Public Class DpLengthWithAdForm
                 DIR.dpway = "1"
                 DIR.popLocation = True
                 If Convert.ToInt32(allDisplay(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(allDisplay(1).Bounds.X))
+                    Me.Location = allDisplay(1).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(allDisplay(0).Bounds.X))
+                    Me.Location = allDisplay(0).Bounds.Location
                 End If
 
             ElseIf dpModel.dpWayMonitor = "2" And dpModel.dpway = "0" Then
@@ -127,9 +125,9 @@ Partial Public Class DpLengthWithAdForm
                     DIR.dpway = "1"
                     DIR.popLocation = True
                     If Convert.ToInt32(allDisplay(0).Bounds.X) = 0 Then
-                        Me.Location = New Point(Convert.ToInt32(allDisplay(1).Bounds.X))
+                        Me.Location = allDisplay(1).Bounds.Location
                     Else
-                        Me.Location = New Point(Convert.ToInt32(allDisplay(0).Bounds.X))
+                        Me.Location = allDisplay(0).Bounds.Location
                     End If
                 End If
             End If
@@ -139,9 +137,9 @@ Partial Public Class DpLengthWithAdForm
                 DIR.dpway = "2"
                 DIR.popLocation = True
                 If Convert.ToInt32(allDisplay(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(allDisplay(2).Bounds.X))
+                    Me.Location = allDisplay(2).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(allDisplay(2).Bounds.X))
+                    Me.Location = allDisplay(2).Bounds.Location
                 End If
             End If
         End If

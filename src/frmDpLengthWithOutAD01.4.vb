@@ -117,9 +117,9 @@ Partial Public Class frmDpLengthWithOutAD01
                 DIR.dpway = "2"
                 DIR.popLocation = True
                 If Convert.ToInt32(screens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(screens(2).Bounds.X))
+                    Me.Location = screens(2).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(screens(2).Bounds.X))
+                    Me.Location = screens(2).Bounds.Location
                 End If
             End If
         End If

@@ -81,13 +81,11 @@ Partial Public Class frmDpLengthWithOutAD02
                 DIR.dpway = "0"
                 DIR.popLocation = False
                 ' Monitor mode 1 goes to whichever screen sits at X = 0, and mode 2 below goes to
-                ' the other one. Only the horizontal offset is used.
+                ' the other one.
                 If Convert.ToInt32(Screens(0).Bounds.X) = 0 Then
-                    ' Point(Int32) takes X from the low 16 bits and Y from the high 16 bits, so a
-                    ' screen at X = 1920 gives (1920, 0).
-                    Me.Location = New Point(Convert.ToInt32(Screens(0).Bounds.X))
+                    Me.Location = Screens(0).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(Screens(1).Bounds.X))
+                    Me.Location = Screens(1).Bounds.Location
                 End If
 
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
@@ -95,9 +93,9 @@ Partial Public Class frmDpLengthWithOutAD02
                     DIR.dpway = "0"
                     DIR.popLocation = False
                     If Convert.ToInt32(Screens(0).Bounds.X) = 0 Then
-                        Me.Location = New Point(Convert.ToInt32(Screens(0).Bounds.X))
+                        Me.Location = Screens(0).Bounds.Location
                     Else
-                        Me.Location = New Point(Convert.ToInt32(Screens(1).Bounds.X))
+                        Me.Location = Screens(1).Bounds.Location
                     End If
                 End If
             End If
@@ -107,9 +105,9 @@ Partial Public Class frmDpLengthWithOutAD02
                 DIR.dpway = "1"
                 DIR.popLocation = True
                 If Convert.ToInt32(Screens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(Screens(1).Bounds.X))
+                    Me.Location = Screens(1).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(Screens(0).Bounds.X))
+                    Me.Location = Screens(0).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "2" And dpModel.dpway = "0" Then
                 ' Unlike mode 1, answering No here does not return, so the skin is still applied
@@ -118,9 +116,9 @@ Partial Public Class frmDpLengthWithOutAD02
                     DIR.dpway = "1"
                     DIR.popLocation = True
                     If Convert.ToInt32(Screens(0).Bounds.X) = 0 Then
-                        Me.Location = New Point(Convert.ToInt32(Screens(1).Bounds.X))
+                        Me.Location = Screens(1).Bounds.Location
                     Else
-                        Me.Location = New Point(Convert.ToInt32(Screens(0).Bounds.X))
+                        Me.Location = Screens(0).Bounds.Location
                     End If
                 End If
             End If
@@ -133,9 +131,9 @@ Partial Public Class frmDpLengthWithOutAD02
                 DIR.dpway = "2"
                 DIR.popLocation = True
                 If Convert.ToInt32(Screens(0).Bounds.X) = 0 Then
-                    Me.Location = New Point(Convert.ToInt32(Screens(2).Bounds.X))
+                    Me.Location = Screens(2).Bounds.Location
                 Else
-                    Me.Location = New Point(Convert.ToInt32(Screens(2).Bounds.X))
+                    Me.Location = Screens(2).Bounds.Location
                 End If
             End If
         End If

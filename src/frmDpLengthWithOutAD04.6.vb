@@ -63,12 +63,10 @@ Partial Public Class frmDpLengthWithOutAD04
             If dpModel.dpWayMonitor = "1" And dpModel.dpway = "0" Then
                 Me.DIR.dpway = "0"
                 Me.DIR.popLocation = False
-                ' The single-integer Point constructor takes x from the low 16 bits and y from the
-                ' high 16 bits, so a left edge of 1920 gives (1920, 0).
                 If Convert.ToInt32(LISTSC(0).Bounds.X) = 0 Then
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(LISTSC(0).Bounds.X))
+                    Me.Location = LISTSC(0).Bounds.Location
                 Else
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(LISTSC(1).Bounds.X))
+                    Me.Location = LISTSC(1).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "1" And dpModel.dpway = "1" Then
                 ' The saved monitor differs from the chosen one, so the user confirms before the
@@ -77,9 +75,9 @@ Partial Public Class frmDpLengthWithOutAD04
                     Me.DIR.dpway = "0"
                     Me.DIR.popLocation = False
                     If Convert.ToInt32(LISTSC(0).Bounds.X) = 0 Then
-                        Me.Location = New System.Drawing.Point(Convert.ToInt32(LISTSC(0).Bounds.X))
+                        Me.Location = LISTSC(0).Bounds.Location
                     Else
-                        Me.Location = New System.Drawing.Point(Convert.ToInt32(LISTSC(1).Bounds.X))
+                        Me.Location = LISTSC(1).Bounds.Location
                     End If
                 End If
             End If
@@ -101,9 +99,9 @@ Partial Public Class frmDpLengthWithOutAD04
                     Me.DIR.dpway = "1"
                     Me.DIR.popLocation = True
                     If Convert.ToInt32(LISTSC(0).Bounds.X) = 0 Then
-                        Me.Location = New System.Drawing.Point(Convert.ToInt32(LISTSC(1).Bounds.X))
+                        Me.Location = LISTSC(1).Bounds.Location
                     Else
-                        Me.Location = New System.Drawing.Point(Convert.ToInt32(LISTSC(0).Bounds.X))
+                        Me.Location = LISTSC(0).Bounds.Location
                     End If
                 End If
             End If
@@ -114,9 +112,9 @@ Partial Public Class frmDpLengthWithOutAD04
                 Me.DIR.dpway = "2"
                 Me.DIR.popLocation = True
                 If Convert.ToInt32(LISTSC(0).Bounds.X) = 0 Then
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(LISTSC(2).Bounds.X))
+                    Me.Location = LISTSC(2).Bounds.Location
                 Else
-                    Me.Location = New System.Drawing.Point(Convert.ToInt32(LISTSC(2).Bounds.X))
+                    Me.Location = LISTSC(2).Bounds.Location
                 End If
             End If
         End If

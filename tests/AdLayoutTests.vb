@@ -34,7 +34,7 @@ Public Class AdLayoutTests
     ''' Each layout with advert images (dpuse 3): the first room's title, number, count and first page
     ''' of names, the clock, the moving notice and the saved speed; the next tick the rest of that
     ''' room (numbers and badges go on), the next the second room; the advert image turns; a patient
-    ''' set to '3' pops up once and is marked '1'; 종료 closes the board and gives the settings back.
+    ''' set to '3' (waiting with a mark left from before the board opened) pops up once and is marked '1'; 종료 closes the board and gives the settings back.
     ''' </summary>
     <Theory>
     <InlineData(21, GetType(DayLengthAdForm), "DaegiLabel", "NumberLabel01", 10)>
@@ -45,6 +45,7 @@ Public Class AdLayoutTests
         Boards.Waiting("01", perPage + 2, "가")
         Boards.Waiting("02", 1, "나")
         Db.Exec("UPDATE jd SET jd_etc7 = '1', jd_xray = '1' WHERE jd_ymd = @Today AND jd_chart = @Chart", New With {Boards.Today, .Chart = "가" & (perPage + 1)})
+        Db.Exec("UPDATE jd SET jd_etc5 = '1' WHERE jd_ymd = @Today AND jd_chart = '나1'", New With {Boards.Today})
         Show(form, layout, 2,
              Sub(f)
                  f.chkNameProtect.Checked = False

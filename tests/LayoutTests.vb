@@ -61,12 +61,18 @@ Public Class LayoutTests
             End Sub, 1500)
     End Sub
 
-    ''' <summary>Layout 10 plays the picked video list (use 2) or turns the picked images (use 3), and pops up a called patient.</summary>
+    ''' <summary>
+    ''' Layout 10 plays the picked video list (use 2) or turns the picked images (use 3), and pops up
+    ''' called patients: two at once one after the other (the earlier first), one of a room with no
+    ''' doctor row, and one whose announced mark was left from before the display opened.
+    ''' </summary>
     <Theory>
     <InlineData(2)>
     <InlineData(3)>
     Public Sub Layout10ShowsItsVideoOrImagesAndPopsUpACall(use As Integer)
-        Boards.Waiting("01", 1, "최라")
+        Boards.Waiting("01", 3, "최라")
+        Boards.Waiting("09", 1, "유령")
+        Db.Exec("UPDATE jd SET jd_etc5 = '1' WHERE jd_ymd = @Today AND jd_chart = '최라3'", New With {Boards.Today})
         Boards.Show(Of frmDpLayout10)(10, 1,
             Sub(f, d)
                 Assert.Equal({use = 2, use = 3}, {d.pnl_video2.Visible, d.pnl_video3.Visible})
@@ -78,20 +84,25 @@ Public Class LayoutTests
                     Assert.Equal({New Size(7, 5), New Size(5, 7)}, {d.pb_adimg1.Image.Size, d.pb_adimg2.Image.Size})
                     Assert.True(d.Timer_img1.Enabled)
                 End If
-                Assert.Equal({"최☆1/내과"}, CallPatient("최라1"))
+                Db.Exec("UPDATE jd SET jd_check = '3' WHERE jd_ymd = @Today AND jd_chart = '최라1'", New With {Boards.Today})
+                Assert.Equal({"최☆1/내과", "최☆2/내과"}, CallPatient("최라2"))
+                Assert.Equal({"유☆1/"}, CallPatient("유령1"))
+                Assert.Equal({"최☆3/내과"}, CallPatient("최라3"))
             End Sub,
             Sub(f) Pick(f, use))
     End Sub
 
     ''' <summary>
     ''' Layout 12 (and 11, its halves swapped) turns the picked images beside the TV (use 1) or the
-    ''' picked video list (use 2), and pops up a called patient.
+    ''' picked video list (use 2), and pops up called patients as layout 10 does.
     ''' </summary>
     <Theory>
     <InlineData(12, 2)>
     <InlineData(11, 1)>
     Public Sub Layout12ShowsImagesBesideItsVideoAndPopsUpACall(layout As Integer, use As Integer)
-        Boards.Waiting("02", 1, "정마")
+        Boards.Waiting("02", 3, "정마")
+        Boards.Waiting("09", 1, "유령")
+        Db.Exec("UPDATE jd SET jd_etc5 = '1' WHERE jd_ymd = @Today AND jd_chart = '정마3'", New With {Boards.Today})
         Boards.Show(Of frmDpLayout12)(layout, 2,
             Sub(f, d)
                 Assert.Same(If(layout = 11, d.SplitContainer1.Panel2, d.SplitContainer1.Panel1), d.pnl_video3.Parent)
@@ -101,7 +112,10 @@ Public Class LayoutTests
                 Assert.Equal({True, False}, {d.pb_adimg1.Visible, d.pb_adimg2.Visible})
                 Assert.Equal(New Size(7, 5), d.pb_adimg1.Image.Size)
                 Assert.True(d.Timer_img1.Enabled)
-                Assert.Equal({"정☆1/외과"}, CallPatient("정마1"))
+                Db.Exec("UPDATE jd SET jd_check = '3' WHERE jd_ymd = @Today AND jd_chart = '정마1'", New With {Boards.Today})
+                Assert.Equal({"정☆1/외과", "정☆2/외과"}, CallPatient("정마2"))
+                Assert.Equal({"유☆1/"}, CallPatient("유령1"))
+                Assert.Equal({"정☆3/외과"}, CallPatient("정마3"))
             End Sub,
             Sub(f) Pick(f, use, images:=True))
     End Sub

@@ -21,8 +21,9 @@ Public Class NoAdLayoutTests
 
     ''' <summary>
     ''' Opened from the settings screen, the board shows the waiting count, clock and this computer's
-    ''' notice; a patient called in pops up once and is marked (jd_etc5 '1'), sent back to waiting is
-    ''' unmarked and pops up again when called again; 종료 closes the board (no call pops up after it)
+    ''' notice; a patient called in (waiting with a mark left from before the board opened) pops up
+    ''' once and is marked (jd_etc5 '1'), sent back to waiting is unmarked and pops up again when
+    ''' called again; 종료 closes the board (no call pops up after it)
     ''' and gives the settings back.
     ''' </summary>
     <Theory>
@@ -31,6 +32,7 @@ Public Class NoAdLayoutTests
     <InlineData(32)>
     Public Sub ShowsCountClockNoticeAndPopsACallUpOnce(layout As Integer)
         Boards.Waiting("01", 3, "김가")
+        Db.Exec("UPDATE jd SET jd_etc5 = '1' WHERE jd_ymd = @Today AND jd_chart = '김가2'", New With {Boards.Today})
         Open(layout, 1,
              Sub(f, d)
                  Assert.Equal({"3", Format(Date.Now, "yyyy-MM-dd"), " " & Notice}, {Ctl(d, "DaegiLabel").Text, Ctl(d, "lblDate").Text, Ctl(d, "txtInfo").Text})

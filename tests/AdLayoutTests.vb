@@ -20,6 +20,7 @@ Public Class AdLayoutTests
         Boards.ClearQueue()
         If modInfo.TableExist(myCon, "", WSREC.DBDir, "displayset") Then Db.Exec("DELETE FROM displayset WHERE ds_computer = @Machine", New With {Seed.Machine})
         If modInfo.TableExist(myCon, "", WSREC.DBDir, "jinryoclose") Then Db.Exec("DELETE FROM jinryoclose WHERE jc_ymd = @Today", New With {Boards.Today})
+        If Not modInfo.TableExist(myCon, "", WSREC.DBDir, "dinfoment") Then modInfo.dinfomentCreate(myCon)
         Db.Exec("REPLACE INTO dinfoment (dif_computer, dif_code, dif_value1, dif_value2) VALUES (@Machine, 'AD', 1, @Notice)", New With {Seed.Machine, Notice})
     End Sub
 

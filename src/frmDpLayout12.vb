@@ -250,8 +250,7 @@ Public Class frmDpLayout12
                 ' Runs only when today still has a waiting row marked '1'; it clears every such
                 ' mark.
                 alterQ = " UPDATE jd SET jd_etc5 = null "
-                alterQ = alterQ & " WHERE jd_etc5 = '1'" &
-                            " AND (jd_check = '2' or jd_check = '0') AND jd_ymd = '" & nToday & "' "
+                alterQ = alterQ & " WHERE jd_etc5 = '1' AND (jd_check = '2' or jd_check = '0') AND jd_ymd = '" & nToday & "' "
 
                 My_EXECUTE(mycon, alterQ, WSREC.DBDir)
 

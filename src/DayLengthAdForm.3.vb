@@ -486,7 +486,7 @@ Daegirepeat:
     Private Function jdNchk(ByVal jCount() As String, cCount() As String, ByVal countNum As Integer, Optional ByVal jjs() As String = Nothing) As Object
         Dim dT1 As DataTable
 
-        If Microsoft.VisualBasic.Right(jjs((CurrentPage * 1) + countNum), 1) IsNot Nothing Then
+        If Microsoft.VisualBasic.Right(jjs((CurrentPage * 1) + countNum), 1) <> "" Then
 
             ' Only the last character of the status decides the look. Any letter other than A, B
             ' or C leaves the label unchanged.

@@ -114,9 +114,9 @@ Public Class PopupJinryo
                     ' Two 1920-wide screens give 1920 + 960 - 448 = 2432.
                     Me.Left = Convert.ToInt32(screens(0).Bounds.Width + Convert.ToInt32(screens(1).Bounds.Width / 2) - (Me.Width / 2))
 
-                ElseIf dt.Rows(0)("ds_dpway") = "2" And di.popLocation = True Then
-                    ' This branch indexes screens(2), so it needs at least three screens, and with
-                    ' two it throws.
+                ElseIf dt.Rows(0)("ds_dpway") = "2" And di.popLocation = True And screens.Length >= 3 Then
+                    ' This branch indexes screens(2), so with two screens it is passed over and the
+                    ' popup keeps its place.
                     Me.Location = New System.Drawing.Point(Convert.ToInt32(screens(2).Bounds.X), Convert.ToInt32(screens(2).Bounds.Y))
                     screenWidth = screens(2).Bounds.Width
                     screenheight = screens(2).Bounds.Height
@@ -149,13 +149,15 @@ Public Class PopupJinryo
         If di.dgSound = "1" Then
             Dim SAPI As New SpeechLib.SpVoice
             Dim objSearcher = New Management.ManagementObjectSearcher("SELECT * FROM Win32_SoundDevice")
-            ' Speech runs only when WMI reports a sound device; otherwise the method returns with
-            ' no wait.
+            ' Speech runs only when WMI reports a sound device; otherwise the popup waits as it
+            ' does without voice.
             If objSearcher.Get().Count > 0 Then
 
                 SAPI.Speak(Replace((di.realName), " ", "") & "님", SpeechLib.SpeechVoiceSpeakFlags.SVSFDefault)
                 SAPI.Speak(Replace((di.Jinryo), " ", "") & "진료실로 들어오세요", SpeechLib.SpeechVoiceSpeakFlags.SVSFDefault)
 
+            Else
+                Threading.Thread.Sleep(5000)
             End If
         Else
             ' Without voice, this five-second block is how long the popup stays up before Close.

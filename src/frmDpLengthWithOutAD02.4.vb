@@ -444,7 +444,7 @@ aNext:
         ' The status is read from its last character: "A" shows the doctor name, "B" shows 휴진 and
         ' "C" shows 수술중. Any other character leaves the title label as it was. jjs is indexed
         ' without a check, so it must be passed.
-        If Not Microsoft.VisualBasic.Right(jjs(_pageIndex * 1 + countNum), 1) Is Nothing Then
+        If Microsoft.VisualBasic.Right(jjs(_pageIndex * 1 + countNum), 1) <> "" Then
             Dim _sch = Microsoft.VisualBasic.Right(jjs(_pageIndex * 1 + countNum), 1)
             Select Case _sch
                 Case "A"

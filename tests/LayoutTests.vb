@@ -133,6 +133,20 @@ Public Class LayoutTests
         Assert.Equal({"홍☆1/내과/centred"}, popups)
     End Sub
 
+    ''' <summary>With the voice on where no sound device is found, the popup stays up as long as without the voice (5 s).</summary>
+    <Fact>
+    Public Sub PopupWithTheVoiceOnButNoSoundDeviceStaysUp()
+        If IO.File.Exists("/proc/asound/cards") Then Return ' this machine has a sound device: the voice speaks instead
+        If Not modInfo.TableExist(myCon, "", WSREC.DBDir, "displayset") Then modInfo.displaysetCreat(myCon)
+        Dim p As New PopupJinryo With {.myCon = myCon}
+        p.di.dgSound = "1"
+        p.di.computer = Seed.Machine
+        Dim watch = Diagnostics.Stopwatch.StartNew()
+        p.Show()
+        Assert.True(Ui.PumpUntil(Function() p.IsDisposed, 9000), "the popup did not close")
+        Assert.InRange(watch.ElapsedMilliseconds, 4500, 9000)
+    End Sub
+
     ''' <summary>Calls the waiting patient of chart (jd_check 3) and returns the popups seen (name/room, then more) until the display has marked every call.</summary>
     Private Function CallPatient(chart As String, Optional more As Func(Of PopupJinryo, String) = Nothing) As List(Of String)
         Db.Exec("UPDATE jd SET jd_check = '3' WHERE jd_ymd = @Today AND jd_chart = @chart", New With {Boards.Today, chart})

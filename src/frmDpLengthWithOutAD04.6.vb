@@ -88,9 +88,9 @@ Partial Public Class frmDpLengthWithOutAD04
                 Me.DIR.dpway = "1"
                 Me.DIR.popLocation = True
                 If Convert.ToInt32(LISTSC(0).Bounds.X) = 0 Then
-                    Me.Location = New System.Drawing.Point(LISTSC(1).Bounds.X, LISTSC(1).Bounds.Y)
+                    Me.Location = LISTSC(1).Bounds.Location
                 Else
-                    Me.Location = New System.Drawing.Point(LISTSC(0).Bounds.X, LISTSC(0).Bounds.Y)
+                    Me.Location = LISTSC(0).Bounds.Location
                 End If
             ElseIf dpModel.dpWayMonitor = "2" And dpModel.dpway = "0" Then
                 ' As with the prompt for choice "1", answering No here falls through, so the colour
